@@ -40,7 +40,7 @@ Public Interface IDataManager
     Sub Edit(ByVal KeyColumns() As String, ByVal KeyVals() As Object, ByVal Values() As Object)
 
     Sub Insert(ByVal myRow As DataRow)
-    Sub Insert(ByVal Values() As Object)
+    Sub Insert(ByVal ParamArray Values() As Object)
 
     Sub Delete(ByVal Position As Integer)
     Sub Delete(ByVal KeyVals() As Object)

@@ -252,7 +252,7 @@ Public Class OdbcDataManager
     End Function
 
     'Insert Methods
-    Public Sub Insert(ByVal Values As Object()) Implements IDataManager.Insert
+    Public Sub Insert(ByVal ParamArray Values As Object()) Implements IDataManager.Insert
         mDt.Rows.Add(Values)
     End Sub
 

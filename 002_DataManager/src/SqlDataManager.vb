@@ -243,7 +243,7 @@ Public Class SqlDataManager
         Return res
     End Function
 
-    Public Sub Insert(ByVal Values() As Object) Implements IDataManager.Insert
+    Public Sub Insert(ByVal ParamArray Values() As Object) Implements IDataManager.Insert
         _mTable.Rows.Add(Values)
     End Sub
     Public Sub Insert(ByVal myRow As DataRow) Implements IDataManager.Insert
