@@ -16,7 +16,7 @@ Public Class AbLL32
         n = 256
         n = GetComputerName(sName, n)
         If n > 0 Then
-            n = InStr(sName, Chr$(0))
+            n = InStr(sName, Chr(0))
             ComputerName = Left$(sName, n - 1)
             GetThisComputerName = True
         End If
@@ -322,12 +322,12 @@ ErrHandler:
         Dim LL1 As Integer
         Dim LL2 As Integer
 
-        Dim DmAct As DataManager.IDataManager = DataManager.sh.GetDataManager("Select Id, ActivationKey, ControlKey From Act")
+        Dim DmAct As DataManager.IDataManager = DataManagerFactory.GetDataManager("Select Id, ActivationKey, ControlKey From Act")
         If DmAct.RecordCount > 0 Then
-            LL1 = DmAct.Dt.Rows(0)(2).ToString.Trim.Length
+            LL1 = DmAct.Table.Rows(0)(2).ToString.Trim.Length
             LL2 = GetKey2.Trim.Length
             If LL2 < LL1 Then LL1 = LL2
-            StrLicenza = FixChars(DmAct.Dt.Rows(0)(2))
+            StrLicenza = FixChars(DmAct.Table.Rows(0)(2))
             StrOpKey = FixChars(GetKey2())
             If LL1 > 0 And StrLicenza = StrOpKey Then
                 Return True
@@ -361,16 +361,16 @@ ef:
         strLicensE &= "XYZ" & ActivKey & "HJK" & ";"
         strLicensE &= Format(Now, "hhmmss") & "QWERTY" & Format(DateTime.Now.Year, "0000") & Format(DateTime.Now.Month, "00") & Format(Now.Day, "00") & "LKJHGFDSAWQ" & ";"
         strLicensE &= nScadenza & "ZASTRGEHYUKNGWRFGPLOMYJ"
-        Dim DmAct As DataManager.IDataManager = DataManager.sh.GetDataManager("Select Id, ActivationKey, ControlKey From Act")
-        If DmAct.Dt.Rows.Count > 0 Then
-            DmAct.Dt.Rows(0)(1) = strLicensE
-            DmAct.Dt.Rows(0)(2) = GetKey2()
+        Dim DmAct As DataManager.IDataManager = DataManagerFactory.GetDataManager("Select Id, ActivationKey, ControlKey From Act")
+        If DmAct.Table.Rows.Count > 0 Then
+            DmAct.Table.Rows(0)(1) = strLicensE
+            DmAct.Table.Rows(0)(2) = GetKey2()
         Else
-            Dim dRow = DmAct.Dt.NewRow
+            Dim dRow = DmAct.Table.NewRow
             dRow(0) = 0
             dRow(1) = strLicensE
             dRow(2) = GetKey2()
-            DmAct.Dt.Rows.Add(dRow)
+            DmAct.Table.Rows.Add(dRow)
         End If
         DmAct.Update()
     End Sub

@@ -7,6 +7,10 @@ Public Class Shc
   Public Shared SelectedID As Int32 = 0
   Public Shared SelectedID2 As Int32 = 0
   Public Shared actForm As frmModello
+  ' The value of PermissionType that may add, change and delete.
+  Public Enum PermissionTypes As Short
+    Amministratore = 1
+  End Enum
   '' Apre la Form
 
   Public Shared Sub OpenForm(ByVal myForm As frmModello, ByVal frmParent As Form)
@@ -53,13 +57,13 @@ Public Class Shc
   Public Shared Sub PopolaCombo(ByVal myCombo As ComboBox, ByVal myQuery As String)
     Dim man As DataManager.IDataManager
 
-    man = DataManager.sh.GetDataManager(myQuery)
+    man = DataManagerFactory.GetDataManager(myQuery)
 
     ' The query's first column becomes the value and its second the displayed text, so it needs at
     ' least two columns.
-    myCombo.ValueMember = man.Dt.Columns(0).ColumnName
-    myCombo.DisplayMember = man.Dt.Columns(1).ColumnName
-    myCombo.DataSource = man.Dt
+    myCombo.ValueMember = man.Table.Columns(0).ColumnName
+    myCombo.DisplayMember = man.Table.Columns(1).ColumnName
+    myCombo.DataSource = man.Table
   End Sub
 
   Public Shared Sub PopolaCombo(ByVal myCombo As ComboBox, ByVal myQuery As String, ByVal Selection As Object)
@@ -81,7 +85,7 @@ Public Class Shc
     Dim ind As Short
 
     ' This first run only supplies the column names for the empty row.
-    man = DataManager.sh.GetDataManager(myQuery)
+    man = DataManagerFactory.GetDataManager(myQuery)
 
     query1 = myQuery.ToLower
     ' The table name is the word after the first standalone "from", found by splitting the
@@ -92,16 +96,16 @@ Public Class Shc
     If AddEmptyRow = True Then
       ' The extra row has value 0 and empty text, and the query is run again with that row
       ' prepended by UNION.
-      myQuery = String.Format("SELECT 0 as {0}, '' as {1} FROM {2} UNION ", man.Dt.Columns(0).ColumnName, man.Dt.Columns(1).ColumnName, strArr(ind + 1)) + myQuery
+      myQuery = String.Format("SELECT 0 as {0}, '' as {1} FROM {2} UNION ", man.Table.Columns(0).ColumnName, man.Table.Columns(1).ColumnName, strArr(ind + 1)) + myQuery
     End If
-    man = DataManager.sh.GetDataManager(myQuery)
+    man = DataManagerFactory.GetDataManager(myQuery)
 
-    myCombo.ValueMember = man.Dt.Columns(0).ColumnName
-    myCombo.DisplayMember = man.Dt.Columns(1).ColumnName
-    myCombo.DataSource = man.Dt
+    myCombo.ValueMember = man.Table.Columns(0).ColumnName
+    myCombo.DisplayMember = man.Table.Columns(1).ColumnName
+    myCombo.DataSource = man.Table
   End Sub
 
-  Public Shared Sub PopolaComboStatica(ByVal myCombo As ComboBox, ByVal Values() As String)
+  Public Shared Sub PopolaComboStatica(ByVal myCombo As ComboBox, ByVal ParamArray Values() As String)
     Dim Ind As Short
 
     myCombo.Items.Clear()
@@ -152,9 +156,9 @@ Public Class Shc
     ' Unbind first so the old rows are gone even if the query throws.
     myGrid.DataSource = Nothing
 
-    myDataMan = DataManager.sh.GetDataManager(Query)
+    myDataMan = DataManagerFactory.GetDataManager(Query)
 
-    myGrid.DataSource = myDataMan.Dt
+    myGrid.DataSource = myDataMan.Table
   End Sub
 
   Public Shared Function SetData(ByVal myDate As String) As String
@@ -203,7 +207,7 @@ Public Class Shc
     Return CStr(strGuid)
   End Function
 
-  Public Shared Sub SettaDate(ByRef TargetRow As DataRow, ByVal SourceRow As DataRow, ByVal FieldsName() As String)
+  Public Shared Sub SettaDate(ByRef TargetRow As DataRow, ByVal SourceRow As DataRow, ByVal ParamArray FieldsName() As String)
     Dim Field As String
 
     For Each Field In FieldsName

@@ -30,7 +30,7 @@ Public Class frmAccoppiamentiAdd
         QST = String.Format(QST, localID)
 
 
-        Me.WorkingData = sh.GetDataManager(QST)
+        Me.WorkingData = DataManagerFactory.GetDataManager(QST)
 
         Call Shc.PopolaCombo(Me.cbFattrice, "SELECT Soggetti.ID, UCASE(Razze.Descrizione+' - '+Soggetti.Nome+' - '+Soggetti.Microchip) " & _
                                             "as NOME FROM Soggetti INNER JOIN Razze ON Soggetti.IDRazza = Razze.ID " & _
@@ -93,8 +93,8 @@ Public Class frmAccoppiamentiAdd
         If cbFattrice.SelectedValue > 0 Then
             Dim QST As String = "SELECT IDRazza FROM Soggetti WHERE ID = " & CLng(Me.cbFattrice.SelectedValue)
 
-            Me.WorkingData1 = sh.GetDataManager(QST)
-            razza = Me.WorkingData1.Dt.Rows(0).Item(0)
+            Me.WorkingData1 = DataManagerFactory.GetDataManager(QST)
+            razza = Me.WorkingData1.Table.Rows(0).Item(0)
         End If
 
         ' With breed 0, the stud list goes back to every enabled male, the same list Load builds.

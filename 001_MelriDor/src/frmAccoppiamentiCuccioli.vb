@@ -11,7 +11,7 @@ Public Class frmAccoppiamentiCuccioli
     Dim NomeFile As String = ""
 
     Private Sub frmAccoppiamentiCuccioli_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If (Shc.PermissionType <> PermissionType.Amministratore) Then
+        If (Shc.PermissionType <> Shc.PermissionTypes.Amministratore) Then
             btnAggiungi.Enabled = False
             btnEliminaA.Enabled = False
         End If
@@ -32,19 +32,19 @@ Public Class frmAccoppiamentiCuccioli
         Shc.SelectedID2 = 0
 
         Sql = "SELECT IDRazza, UCase(Nome) FROM Soggetti WHERE ID = " & LocalID2
-        WorkingData = sh.GetDataManager(Sql)
+        WorkingData = DataManagerFactory.GetDataManager(Sql)
         ' Rows(0) requires the subject to exist; with no row this line throws.
-        NomeFemmina = WorkingData.Dt.Rows(0)(1)
-        IDRazza = WorkingData.Dt.Rows(0)(0)
+        NomeFemmina = WorkingData.Table.Rows(0)(1)
+        IDRazza = WorkingData.Table.Rows(0)(0)
 
         Sql = "SELECT Accoppiamenti.ID, UCase(Soggetti.Nome) as NomeMaschio FROM Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDMaschio = Soggetti.ID WHERE Accoppiamenti.ID = " & localID
-        WorkingData = sh.GetDataManager(Sql)
-        NomeMaschio = WorkingData.Dt.Rows(0)(1)
+        WorkingData = DataManagerFactory.GetDataManager(Sql)
+        NomeMaschio = WorkingData.Table.Rows(0)(1)
 
         ' The date column's name comes from configuration, not a fixed field.
         Sql = "SELECT ID, " & Shc.ConfigData("DataNascita") & " FROM Accoppiamenti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(Sql)
-        DataAccoppiamento = WorkingData.Dt.Rows(0)(1)
+        WorkingData = DataManagerFactory.GetDataManager(Sql)
+        DataAccoppiamento = WorkingData.Table.Rows(0)(1)
 
         lblTitNome.Text = NomeFemmina & " x " & NomeMaschio
         If DataAccoppiamento <> "" Then lblTitNome.Text = NomeFemmina & " x " & NomeMaschio & " - " & DataAccoppiamento
@@ -72,14 +72,14 @@ Public Class frmAccoppiamentiCuccioli
 
         ' Abilitato is selected so the rows can be written back by Update.
         sql = "SELECT ID, UCase(Nome) AS NOME, Ucase(Sesso) as SESSO, UCase(Microchip) AS MICROCHIP, ABILITATO FROM Soggetti WHERE Abilitato = True AND IDAccoppiamento = " & localID
-        WorkingData = sh.GetDataManager(sql)
+        WorkingData = DataManagerFactory.GetDataManager(sql)
 
         Summary = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If Summary = DialogResult.No Then Exit Sub
 
         ' With no selected row the ID stays 0.
         If dgvRicerca.SelectedRows.Count > 0 Then IDSelezionato = dgvRicerca.SelectedRows(0).Cells(0).Value
-        For Each Riga As DataRow In WorkingData.Dt.Rows
+        For Each Riga As DataRow In WorkingData.Table.Rows
             ' Removal only flags the row as disabled; the refreshed grid hides it through the
             ' Abilitato = True filter.
             If Riga("ID") = IDSelezionato Then Riga("Abilitato") = False

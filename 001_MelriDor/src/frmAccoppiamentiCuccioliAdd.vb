@@ -22,23 +22,23 @@ Public Class frmAccoppiamentiCuccioliAdd
 
         SQLString = "SELECT Soggetti.ID, UCase(Soggetti.Nome) as NomeFemmina, Soggetti.IDRazza FROM Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina = Soggetti.ID WHERE Accoppiamenti.ID = " & localID
 
-        WorkingData = sh.GetDataManager(SQLString)
+        WorkingData = DataManagerFactory.GetDataManager(SQLString)
 
         ' Rows(0) assumes the mating exists. With no matching row this line raises an exception.
-        Femmina = WorkingData.Dt.Rows(0).Item(1)
-        IDRazza = WorkingData.Dt.Rows(0).Item(2)
+        Femmina = WorkingData.Table.Rows(0).Item(1)
+        IDRazza = WorkingData.Table.Rows(0).Item(2)
 
         SQLString = "SELECT Soggetti.ID, UCase(Soggetti.Nome) as NomeMaschio FROM Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDMaschio = Soggetti.ID WHERE Accoppiamenti.ID = " & localID
 
-        WorkingData = sh.GetDataManager(SQLString)
+        WorkingData = DataManagerFactory.GetDataManager(SQLString)
 
-        Maschio = WorkingData.Dt.Rows(0).Item(1)
+        Maschio = WorkingData.Table.Rows(0).Item(1)
 
         SQLString = "SELECT ID, " & ConfigData("DataNascita") & " FROM Accoppiamenti WHERE ID = " & localID
 
-        WorkingData = sh.GetDataManager(SQLString)
+        WorkingData = DataManagerFactory.GetDataManager(SQLString)
 
-        DataNascita = WorkingData.Dt.Rows(0).Item(1)
+        DataNascita = WorkingData.Table.Rows(0).Item(1)
         lblTitNome.Text = Femmina & " x " & Maschio
         If DataNascita <> "" Then
             lblTitNome.Text = Femmina & " x " & Maschio & " - " & DataNascita
@@ -72,7 +72,7 @@ Public Class frmAccoppiamentiCuccioliAdd
 
         ' This must stay the last query in this method. The Insert in btnSalva_Click writes
         ' through this WorkingData, with the Soggetti column layout loaded here.
-        WorkingData = sh.GetDataManager(SQLString)
+        WorkingData = DataManagerFactory.GetDataManager(SQLString)
         tbNascita.Text = DataNascita
     End Sub
 

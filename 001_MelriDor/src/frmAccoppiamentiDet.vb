@@ -94,7 +94,7 @@ Public Class frmAccoppiamentiDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         ' elimina record
         Dim query As String = "SELECT ID, Abilitato FROM Accoppiamenti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(query)
+        WorkingData = DataManagerFactory.GetDataManager(query)
 
         Dim risp As DialogResult = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", _
                                                       "Eliminazione Record", MessageBoxButtons.YesNo, _
@@ -104,7 +104,7 @@ Public Class frmAccoppiamentiDet
         End If
         ' Deletion is soft: the row stays and Abilitato is set to False. The record is fetched
         ' before the question is asked, and Rows(0) assumes it exists.
-        WorkingData.Dt.Rows(0).Item("Abilitato") = False
+        WorkingData.Table.Rows(0).Item("Abilitato") = False
         WorkingData.Update()
 
         OpenForm(New frmAccoppiamenti, My.Forms.frmMDIHome, True)
@@ -185,11 +185,11 @@ Public Class frmAccoppiamentiDet
             Const query As String = "SELECT ID, IDFemmina, IDMaschio, DataCaloreI,DataCaloreF, DataAccoppiamentoI, DataAccoppiamentoF, " & _
                 "Esito, DataNascita, NMaschi, NFemmine, NMorti, Cesareo, UCase(Nota) as NOTA, Abilitato " & _
                 "FROM Accoppiamenti WHERE ID = {0}"
-            TmpData = sh.GetDataManager(String.Format(query, localID))
+            TmpData = DataManagerFactory.GetDataManager(String.Format(query, localID))
             ' The save rereads the record by localID into TmpData and writes through that table.
             ' The bound row at BM.Position supplies the values, and the five date column names are
             ' handed to SettaDate.
-            SettaDate(TmpData.Dt.Rows(0), WorkingData.Dt.Rows(BM.Position), "DataCaloreI", "DataCaloreF", "DataAccoppiamentoI", _
+            SettaDate(TmpData.Table.Rows(0), WorkingData.Table.Rows(BM.Position), "DataCaloreI", "DataCaloreF", "DataAccoppiamentoI", _
              "DataAccoppiamentoF", "DataNascita")
             TmpData.Update()
 
@@ -256,11 +256,11 @@ Public Class frmAccoppiamentiDet
         "WHERE Accoppiamenti.ID = " & localID
         ' Rows(0) assumes the record exists and its female is in Soggetti. An empty result throws
         ' here.
-        WorkingData = sh.GetDataManager(query)
-        nome = WorkingData.Dt.Rows(0).Item(1)
+        WorkingData = DataManagerFactory.GetDataManager(query)
+        nome = WorkingData.Table.Rows(0).Item(1)
         ' idtipo is a Short, so a breed ID above 32767 overflows on this assignment.
-        idtipo = WorkingData.Dt.Rows(0).Item(0)
-        LocalID2 = WorkingData.Dt.Rows(0).Item(2)
+        idtipo = WorkingData.Table.Rows(0).Item(0)
+        LocalID2 = WorkingData.Table.Rows(0).Item(2)
 
         lblTitNome.Text = nome
 
@@ -270,9 +270,9 @@ Public Class frmAccoppiamentiDet
         ", Esito, " & ConfigData("DataNascita") & ", NMaschi, NFemmine, NMorti, Cesareo, UCASE(Nota) AS Nota, Abilitato " & _
         "FROM Accoppiamenti WHERE ID = {0}"
         query = String.Format(query, localID)
-        WorkingData = sh.GetDataManager(query)
+        WorkingData = DataManagerFactory.GetDataManager(query)
         ' BM tracks the current row of this table, and saving reads the row at its position.
-        BM = BindingContext(WorkingData.Dt)
+        BM = BindingContext(WorkingData.Table)
 
         ' Only enabled males of the female's breed with IDTipo 2 are offered as studs.
         PopolaCombo(cbStallone, "SELECT ID, UCASE(Nome) as NOME FROM Soggetti WHERE Abilitato = true AND IDRazza = " & _
@@ -287,19 +287,19 @@ Public Class frmAccoppiamentiDet
         ' Bindings pick columns by position, so they rely on the SELECT order above: 2 IDMaschio,
         ' 3-6 the heat and mating dates, 7 Esito, 8 DataNascita, 9-11 the litter counts, 12
         ' Cesareo, 13 Nota. Reordering the query shifts every binding.
-        cbStallone.DataBindings.Add(New Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns(2).ColumnName))
-        tbDataCaloreI.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(3).ColumnName))
-        tbDataCaloreF.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(4).ColumnName))
-        tbDataAccoppiamentoI.DataBindings.Add(New Binding("text", WorkingData.Dt, WorkingData.Dt.Columns(5).ColumnName))
-        tbDataAccoppiamentoF.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(6).ColumnName))
-        cbEsito.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(7).ColumnName))
+        cbStallone.DataBindings.Add(New Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns(2).ColumnName))
+        tbDataCaloreI.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(3).ColumnName))
+        tbDataCaloreF.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(4).ColumnName))
+        tbDataAccoppiamentoI.DataBindings.Add(New Binding("text", WorkingData.Table, WorkingData.Table.Columns(5).ColumnName))
+        tbDataAccoppiamentoF.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(6).ColumnName))
+        cbEsito.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(7).ColumnName))
 
-        tbDataNascita.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(8).ColumnName))
-        tbMaschi.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(9).ColumnName))
-        tbFemmine.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(10).ColumnName))
-        tbMorti.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(11).ColumnName))
-        chkCesareo.DataBindings.Add(New Binding("Checked", WorkingData.Dt, WorkingData.Dt.Columns(12).ColumnName))
-        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(13).ColumnName))
+        tbDataNascita.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(8).ColumnName))
+        tbMaschi.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(9).ColumnName))
+        tbFemmine.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(10).ColumnName))
+        tbMorti.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(11).ColumnName))
+        chkCesareo.DataBindings.Add(New Binding("Checked", WorkingData.Table, WorkingData.Table.Columns(12).ColumnName))
+        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(13).ColumnName))
 
         If cbEsito.Text = "GRAVIDA" Then
             btnCuccioli.Enabled = True

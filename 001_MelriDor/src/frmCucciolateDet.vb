@@ -15,31 +15,31 @@ Partial Public Class frmCucciolateDet
         'CERCO LE INFORMAZIONI PER LA TABELLA SOPRA
         LocalSQL = "SELECT ID, IDFemmina, IDMaschio FROM Accoppiamenti WHERE ID = {0}"
         LocalSQL = String.Format(LocalSQL, localID)
-        WorkingData = sh.GetDataManager(LocalSQL)
+        WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
 
         ' Rows(0) is read without a check, so the mating must exist. Item(1) is IDFemmina and
         ' Item(2) is IDMaschio, following the SELECT column order.
-        Dim idFemmina As Integer = WorkingData.Dt.Rows(0).Item(1)
-        Dim idMaschio As Integer = WorkingData.Dt.Rows(0).Item(2)
+        Dim idFemmina As Integer = WorkingData.Table.Rows(0).Item(1)
+        Dim idMaschio As Integer = WorkingData.Table.Rows(0).Item(2)
 
         LocalSQL = "SELECT ID, Nome, Microchip, TipoIscrizione, NumIscrizione FROM Soggetti WHERE ID = {0}"
         LocalSQL = String.Format(LocalSQL, idMaschio)
-        WorkingData = sh.GetDataManager(LocalSQL)
+        WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
         ' Items 1 to 4 are Nome, Microchip, TipoIscrizione and NumIscrizione. The sire must exist
         ' in Soggetti.
-        lnkPadre.Text = WorkingData.Dt.Rows(0).Item(1) & " - MICROCHIP: " & WorkingData.Dt.Rows(0).Item(2) & " - " & WorkingData.Dt.Rows(0).Item(3) & ": " & WorkingData.Dt.Rows(0).Item(4)
+        lnkPadre.Text = WorkingData.Table.Rows(0).Item(1) & " - MICROCHIP: " & WorkingData.Table.Rows(0).Item(2) & " - " & WorkingData.Table.Rows(0).Item(3) & ": " & WorkingData.Table.Rows(0).Item(4)
 
         LocalSQL = "SELECT ID, Nome, Microchip, TipoIscrizione, NumIscrizione FROM Soggetti WHERE ID = {0}"
         LocalSQL = String.Format(LocalSQL, idFemmina)
-        WorkingData = sh.GetDataManager(LocalSQL)
-        lnkMadre.Text = WorkingData.Dt.Rows(0).Item(1) & " - MICROCHIP: " & WorkingData.Dt.Rows(0).Item(2) & " - " & WorkingData.Dt.Rows(0).Item(3) & ": " & WorkingData.Dt.Rows(0).Item(4)
+        WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
+        lnkMadre.Text = WorkingData.Table.Rows(0).Item(1) & " - MICROCHIP: " & WorkingData.Table.Rows(0).Item(2) & " - " & WorkingData.Table.Rows(0).Item(3) & ": " & WorkingData.Table.Rows(0).Item(4)
 
         'CERCO LE INFORMAZIONI PER LA TABELLA SOTTO
         LocalSQL = "SELECT Soggetti.ID, Soggetti.NOME, Soggetti.SESSO, Soggetti.DataNascita, Soggetti.MICROCHIP, (Proprietari.Cognome+' '+Proprietari.Nome) as PROPRIETARIO, Proprietari.CodFisc, Proprietari.Indirizzo, Proprietari.Citta, Province.Descrizione FROM (Soggetti LEFT OUTER JOIN Proprietari ON Soggetti.IDProprietario = Proprietari.ID)LEFT JOIN Province ON Proprietari.Provincia = Province.ID "
         ' Only enabled subjects of this mating are listed. Sorting by Nome sets the top-to-bottom
         ' order of the labels.
         LocalSQL = LocalSQL + " WHERE Soggetti.Abilitato = True AND Soggetti.IDAccoppiamento = " & localID & " ORDER BY Soggetti.Nome"
-        WorkingData = sh.GetDataManager(LocalSQL)
+        WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
 
         Dim cont As Short
         Dim Y As Short
@@ -52,9 +52,9 @@ Partial Public Class frmCucciolateDet
                 newEtichetta.AutoSize = True
                 ' Item indexes follow the SELECT list. Item 5 is the owner's surname and name
                 ' joined in SQL.
-                newEtichetta.Text = WorkingData.Dt.Rows(cont).Item(1) & " - " & WorkingData.Dt.Rows(cont).Item(2) & " - Nato: " & WorkingData.Dt.Rows(cont).Item(3) & " - Microchip: " & WorkingData.Dt.Rows(cont).Item(4) & vbCrLf & _
-                              "  ---> " & WorkingData.Dt.Rows(cont).Item(5) & " - CF: " & WorkingData.Dt.Rows(cont).Item(6) & vbCrLf & _
-                              "       " & WorkingData.Dt.Rows(cont).Item(7) & " - " & WorkingData.Dt.Rows(cont).Item(8) & " (" & WorkingData.Dt.Rows(cont).Item(9) & ")"
+                newEtichetta.Text = WorkingData.Table.Rows(cont).Item(1) & " - " & WorkingData.Table.Rows(cont).Item(2) & " - Nato: " & WorkingData.Table.Rows(cont).Item(3) & " - Microchip: " & WorkingData.Table.Rows(cont).Item(4) & vbCrLf & _
+                              "  ---> " & WorkingData.Table.Rows(cont).Item(5) & " - CF: " & WorkingData.Table.Rows(cont).Item(6) & vbCrLf & _
+                              "       " & WorkingData.Table.Rows(cont).Item(7) & " - " & WorkingData.Table.Rows(cont).Item(8) & " (" & WorkingData.Table.Rows(cont).Item(9) & ")"
                 Dim nomeFont As String = "Palatino Linotype"
                 Dim dimFont As Short = 9
 

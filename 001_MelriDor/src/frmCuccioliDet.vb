@@ -42,14 +42,14 @@ Public Class frmCuccioliDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         ' Deletion is logical: Abilitato is set to False and the row stays in Soggetti.
         Dim SQL As String = "SELECT ID, Abilitato FROM Soggetti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(SQL)
+        WorkingData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
             Exit Sub
         End If
         ' The row is written only after a Yes. The list form then replaces this one.
-        WorkingData.Dt.Rows(0)("Abilitato") = False
+        WorkingData.Table.Rows(0)("Abilitato") = False
         WorkingData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub
@@ -121,8 +121,8 @@ Public Class frmCuccioliDet
         ' ID, and Shc.SettaDate receives both this row and the bound row at BM.Position before
         ' TmpData.Update writes it.
         Dim strSQL As String = "SELECT ID, IDRazza, Nome, Sesso, Colore, Taglia, DATANASCITA, DataMorte, DataAcquisto, DataCessione, TipoIscrizione, NumIscrizione, Tatuaggio, Microchip, IDAllevatore, IDProprietario, InAllevamento, Nota, Abilitato,IDStato, IDPedigreeTipo FROM Soggetti WHERE ID = {0}"
-        TmpData = sh.GetDataManager(String.Format(strSQL, localID))
-        Shc.SettaDate(TmpData.Dt.Rows(0), WorkingData.Dt.Rows(BM.Position), "DataNascita", "DataMorte", "DataAcquisto", "DataCessione")
+        TmpData = DataManagerFactory.GetDataManager(String.Format(strSQL, localID))
+        Shc.SettaDate(TmpData.Table.Rows(0), WorkingData.Table.Rows(BM.Position), "DataNascita", "DataMorte", "DataAcquisto", "DataCessione")
         TmpData.Update()
     End Sub
 
@@ -177,8 +177,8 @@ Public Class frmCuccioliDet
         ' before opening.
         localID = Shc.SelectedID : Shc.SelectedID = 0
         SQL = String.Format(SQL, localID)
-        WorkingData = sh.GetDataManager(SQL)
-        BM = Me.BindingContext(WorkingData.Dt)
+        WorkingData = DataManagerFactory.GetDataManager(SQL)
+        BM = Me.BindingContext(WorkingData.Table)
 
         Shc.PopolaCombo(cbRazza, "SELECT ID, UCASE(Descrizione) as Descrizione FROM Razze WHERE Abilitato = true ORDER BY Descrizione", True)
         Shc.PopolaComboStatica(cbSesso, New String() {"", "F", "M"})
@@ -189,43 +189,43 @@ Public Class frmCuccioliDet
         Dim strProp As String = ""
         ' Index 15 is IDProprietario in the SELECT above. Rows(0) assumes the ID matched a row.
         ' The value must fit an Int16, and 0 means no owner.
-        IDProprietario = WorkingData.Dt.Rows(0)(15)
+        IDProprietario = WorkingData.Table.Rows(0)(15)
 
         ' When no owner row exists, Rows(0) throws, the empty Catch swallows it, and the owner box
         ' stays blank.
-        TmpData = sh.GetDataManager("SELECT ID, UCase(Cognome+' '+Nome+' - '+CodFisc) as Proprietario FROM Proprietari WHERE ID = " & IDProprietario)
+        TmpData = DataManagerFactory.GetDataManager("SELECT ID, UCase(Cognome+' '+Nome+' - '+CodFisc) as Proprietario FROM Proprietari WHERE ID = " & IDProprietario)
         Try
-            strProp = TmpData.Dt.Rows(0)(1)
+            strProp = TmpData.Table.Rows(0)(1)
         Catch ex As Exception
         End Try
 
         ' Bindings use the column's position, not its name. IDAllevatore (14) and Abilitato (18)
         ' are not bound. The owner (15) is shown as plain text from the lookup, so editing never
         ' changes it.
-        tbNome.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(2).ColumnName))
-        cbRazza.DataBindings.Add(New Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns(1).ColumnName))
-        cbSesso.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(3).ColumnName))
-        tbColore.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(4).ColumnName))
-        tbTaglia.DataBindings.Add(New Binding("text", WorkingData.Dt, WorkingData.Dt.Columns(5).ColumnName))
-        tbNascita.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(6).ColumnName))
-        tbMorte.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(7).ColumnName))
-        tbAcquistato.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(8).ColumnName))
-        tbCeduto.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(9).ColumnName))
-        cbIscritto.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(10).ColumnName))
-        tbIscrittoN.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(11).ColumnName))
-        tbTatuaggio.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(12).ColumnName))
-        tbMicrochip.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(13).ColumnName))
+        tbNome.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(2).ColumnName))
+        cbRazza.DataBindings.Add(New Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns(1).ColumnName))
+        cbSesso.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(3).ColumnName))
+        tbColore.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(4).ColumnName))
+        tbTaglia.DataBindings.Add(New Binding("text", WorkingData.Table, WorkingData.Table.Columns(5).ColumnName))
+        tbNascita.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(6).ColumnName))
+        tbMorte.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(7).ColumnName))
+        tbAcquistato.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(8).ColumnName))
+        tbCeduto.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(9).ColumnName))
+        cbIscritto.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(10).ColumnName))
+        tbIscrittoN.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(11).ColumnName))
+        tbTatuaggio.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(12).ColumnName))
+        tbMicrochip.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(13).ColumnName))
         tbProprietario.Text = strProp
-        chkPresente.DataBindings.Add(New Binding("Checked", WorkingData.Dt, WorkingData.Dt.Columns(16).ColumnName))
-        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(17).ColumnName))
-        cbStato.DataBindings.Add(New Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns(19).ColumnName))
-        cbPedigree.DataBindings.Add(New Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns(20).ColumnName))
+        chkPresente.DataBindings.Add(New Binding("Checked", WorkingData.Table, WorkingData.Table.Columns(16).ColumnName))
+        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(17).ColumnName))
+        cbStato.DataBindings.Add(New Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns(19).ColumnName))
+        cbPedigree.DataBindings.Add(New Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns(20).ColumnName))
 
     End Sub
 
     Private Sub lblRiproduzione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRiproduzione.Click
         Dim SQL As String = "SELECT ID, IDTipo FROM Soggetti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(SQL)
+        WorkingData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler passare questo cucciolo in RIPORODUZIONE?", "Trasferimento in Riproduzione", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
@@ -233,7 +233,7 @@ Public Class frmCuccioliDet
         End If
         ' Only IDTipo changes. The rest of the record is kept as it is, and the list form reopens
         ' afterwards.
-        WorkingData.Dt.Rows(0)("IDTipo") = 2
+        WorkingData.Table.Rows(0)("IDTipo") = 2
         WorkingData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub

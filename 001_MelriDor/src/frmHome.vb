@@ -173,7 +173,7 @@ Public Class frmHome
 
             ' The record is loaded before the user is asked. Answering No exits without writing
             ' anything.
-            WorkingData = DataManager.sh.GetDataManager(Sql)
+            WorkingData = DataManagerFactory.GetDataManager(Sql)
 
             Dim answer As DialogResult
             ' Button2 (No) is the default, so pressing Enter does not dismiss the reminder.
@@ -182,7 +182,7 @@ Public Class frmHome
 
             ' Item(1) is the second column of the SELECT above, which is the flag. Rows(0)
             ' requires the row with this ID to still exist.
-            WorkingData.Dt.Rows(0).Item(1) = True
+            WorkingData.Table.Rows(0).Item(1) = True
             WorkingData.Update()
 
             ' The list is re-queried instead of removing the grid row, so it matches the database
@@ -215,13 +215,13 @@ Public Class frmHome
             Dim AccoppiamentoID As Short = dgvModA.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, AccoppiamentoID)
 
-            WorkingData = DataManager.sh.GetDataManager(Sql)
+            WorkingData = DataManagerFactory.GetDataManager(Sql)
 
             Dim answer As DialogResult
             answer = MessageBox.Show("Sei sicuro di voler disabilitare questo promemoria?", "Eliminazione Promemoria", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
             If answer = Windows.Forms.DialogResult.No Then Exit Sub
 
-            WorkingData.Dt.Rows(0).Item(1) = True
+            WorkingData.Table.Rows(0).Item(1) = True
             WorkingData.Update()
 
             PopolaGrid(dgvModA, "SELECT Accoppiamenti.ID, Ucase(Soggetti.Nome) AS MADRE , UCase(Soggetti_1.Nome) AS PADRE, DateAdd(""d"",25, " & _
@@ -253,13 +253,13 @@ Public Class frmHome
             Dim SanitariaID As Short = dgvSverminazioni.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
-            WorkingData = DataManager.sh.GetDataManager(Sql)
+            WorkingData = DataManagerFactory.GetDataManager(Sql)
 
             Dim answer As DialogResult
             answer = MessageBox.Show("Sei sicuro di voler disabilitare questo promemoria?", "Eliminazione Promemoria", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
             If answer = Windows.Forms.DialogResult.No Then Exit Sub
 
-            WorkingData.Dt.Rows(0).Item(1) = True
+            WorkingData.Table.Rows(0).Item(1) = True
             WorkingData.Update()
 
             PopolaGrid(dgvSverminazioni, "SELECT Sanitaria.ID, UCase(Razze.Descrizione) AS RAZZA, UCase(Soggetti.Nome) AS NOME, DateAdd(""M"",1, " & _
@@ -290,13 +290,13 @@ Public Class frmHome
             Dim SanitariaID As Short = dgvVaccinazioni.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
-            WorkingData = DataManager.sh.GetDataManager(Sql)
+            WorkingData = DataManagerFactory.GetDataManager(Sql)
 
             Dim answer As DialogResult
             answer = MessageBox.Show("Sei sicuro di voler disabilitare questo promemoria?", "Eliminazione Promemoria", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
             If answer = Windows.Forms.DialogResult.No Then Exit Sub
 
-            WorkingData.Dt.Rows(0).Item(1) = True
+            WorkingData.Table.Rows(0).Item(1) = True
             WorkingData.Update()
 
             PopolaGrid(dgvVaccinazioni, "SELECT Sanitaria.ID, UCase(Razze.Descrizione) AS RAZZA, UCase(Soggetti.Nome) AS NOME, DateAdd(""d"",45, I" & _
@@ -329,7 +329,7 @@ Public Class frmHome
             Dim SanitariaID As Short = dgvVarie.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
-            WorkingData = DataManager.sh.GetDataManager(Sql)
+            WorkingData = DataManagerFactory.GetDataManager(Sql)
 
             Dim answer As DialogResult
             answer = MessageBox.Show("Sei sicuro di voler disabilitare questo promemoria?", "Eliminazione Promemoria", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
@@ -337,8 +337,8 @@ Public Class frmHome
 
             ' The Varie list filters on "Promemoria = True", so writing False is what hides this
             ' row.
-            WorkingData.Dt.Rows(0).Item(1) = False
-            WorkingData.Dt.Rows(0).Item(2) = 0
+            WorkingData.Table.Rows(0).Item(1) = False
+            WorkingData.Table.Rows(0).Item(2) = 0
             WorkingData.Update()
 
             PopolaGrid(dgvVarie, "SELECT Sanitaria.ID, UCase(Razze.Descrizione) AS RAZZA, UCase(Soggetti.Nome) AS NOME, Soggetti.Microchip AS MICROC" & _

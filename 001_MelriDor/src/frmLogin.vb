@@ -8,20 +8,20 @@ Public Class frmLogin
 
     Private Sub OK_Click(ByVal sender As System.Object, _
       ByVal e As System.EventArgs) Handles OK.Click
-        Dim UserLog As IDataManager = sh.GetDataManager _
+        Dim UserLog As IDataManager = DataManagerFactory.GetDataManager _
             (String.Format("Select Nome, Cognome, IdPermesso From Utenti Where UserId = '{0}' And Pwd = '{1}' And Attivo = TRUE", _
                            Replace(UsernameTextBox.Text, "'", "''"), Replace(PasswordTextBox.Text, "'", "''")))
 
         If Not UserLog.IsEmpty Then
-            Shc.PermissionType = CType(UserLog.Dt.Rows(0).Item(2), Int16)
-            Shc.UserName = UserLog.Dt.Rows(0).Item(0) & " " & UserLog.Dt.Rows(0).Item(1)
-            WorkingData = sh.GetDataManager(LocalSQL)
-            nAccessi = CType(WorkingData.Dt.Rows(0).Item(1), Int16)
+            Shc.PermissionType = CType(UserLog.Table.Rows(0).Item(2), Int16)
+            Shc.UserName = UserLog.Table.Rows(0).Item(0) & " " & UserLog.Table.Rows(0).Item(1)
+            WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
+            nAccessi = CType(WorkingData.Table.Rows(0).Item(1), Int16)
 
             Dim dbdemo As New AbLL32
             If dbdemo.DBCheckActivation() = False And nAccessi < 60 Then
                 nAccessi = nAccessi + 1
-                WorkingData.Dt.Rows(0).Item(1) = nAccessi
+                WorkingData.Table.Rows(0).Item(1) = nAccessi
                 WorkingData.Update()
                 Dim nAccessiRimanenti As Int16 = New Int16
                 nAccessiRimanenti = 60 - nAccessi

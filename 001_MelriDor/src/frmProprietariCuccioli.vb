@@ -1,4 +1,4 @@
-Imports DataManager.sh
+Imports DataManager.DataManagerFactory
 
 Public Class frmProprietariCuccioli
 
@@ -17,7 +17,7 @@ Public Class frmProprietariCuccioli
 
         WorkingData = GetDataManager(sql)
         ' Surname first, then first name; assumes the owner row exists.
-        lblTitNome.Text = WorkingData.Dt.Rows(0)(1) & " " & WorkingData.Dt.Rows(0)(0)
+        lblTitNome.Text = WorkingData.Table.Rows(0)(1) & " " & WorkingData.Table.Rows(0)(0)
 
         ' DataCessione is stored as yyyymmdd digits and shown as dd/mm/yyyy; zero shows an empty
         ' cell.

@@ -35,7 +35,7 @@ Public Class frmRazzeAdd
 
     Private Sub frmRazzeAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Other users can still open the form, but they cannot save.
-        If Shc.PermissionType <> ePermissionTypes.Administrator Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnSalva.Enabled = False
         End If
 
@@ -49,7 +49,7 @@ Public Class frmRazzeAdd
 
         sql = String.Format(sql, localID)
         'carico nella variabile workingdata l'istruzione
-        Me.WorkingData = DataManager.SH.GetDataManager(sql)
+        Me.WorkingData = DataManagerFactory.GetDataManager(sql)
         'popolo la combo degli Affissi solo con quelli ATTIVI perche' le razze nascono sempre attive
         Shc.PopolaCombo(cbAffisso, "SELECT ID, UCASE(Descrizione) as Descrizione FROM Affissi WHERE Abilitato = true ORDER BY Descrizione", True)
 

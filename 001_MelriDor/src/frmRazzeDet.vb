@@ -76,7 +76,7 @@ Public Class frmRazzeDet
         Else
             ' The query loads at most the one row for localID; the record is only marked disabled,
             ' not removed from Razze.
-            WorkingData.Dt.Rows(0).Item("Abilitato") = False
+            WorkingData.Table.Rows(0).Item("Abilitato") = False
             WorkingData.Update()
             Shc.OpenForm(New frmRazze, frmMDIHome, True)
         End If
@@ -96,8 +96,8 @@ Public Class frmRazzeDet
 
         localID = Shc.SelectedID
         sqlComm = String.Format(sqlComm, localID)
-        WorkingData = DataManager.sh.GetDataManager(sqlComm)
-        BM = Me.BindingContext.Item(WorkingData.Dt)
+        WorkingData = DataManagerFactory.GetDataManager(sqlComm)
+        BM = Me.BindingContext.Item(WorkingData.Table)
 
         ' The combo is filled before SelectedValue is bound, so the stored IDAffisso can match an
         ' item.
@@ -107,8 +107,8 @@ Public Class frmRazzeDet
 
         ' Columns are taken by index from the SELECT: 1 is IDAffisso, 2 Razza, 3 Nota, so changing
         ' the query's column order breaks these bindings.
-        tbRazza.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns.Item(2).ColumnName))
-        cbAffisso.DataBindings.Add(New Windows.Forms.Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns.Item(1).ColumnName))
-        tbNote.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns.Item(3).ColumnName))
+        tbRazza.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Table, WorkingData.Table.Columns.Item(2).ColumnName))
+        cbAffisso.DataBindings.Add(New Windows.Forms.Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns.Item(1).ColumnName))
+        tbNote.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Table, WorkingData.Table.Columns.Item(3).ColumnName))
     End Sub
 End Class

@@ -23,9 +23,9 @@ Public Class frmRelProprietario
         Dim query As String
         Dim proprietario As String = ""
         query = "SELECT ID, UCase(Nome) FROM Soggetti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(query)
+        WorkingData = DataManagerFactory.GetDataManager(query)
         ' Assumes a Soggetti row with this ID exists; an empty result fails here.
-        proprietario = WorkingData.Dt.Rows(0).Item(1)
+        proprietario = WorkingData.Table.Rows(0).Item(1)
         lblTitNome.Text = proprietario
 
         'popolamento grid
@@ -76,8 +76,8 @@ Public Class frmRelProprietario
         If dgvRicerca.SelectedRows.Count = 0 Then Exit Sub
         Dim query As String
         query = "SELECT ID, IDProprietario FROM Soggetti WHERE ID = " & localID
-        WorkingData = sh.GetDataManager(query)
-        WorkingData.Dt.Rows(0).Item(1) = dgvRicerca.SelectedRows(0).Cells(0).Value
+        WorkingData = DataManagerFactory.GetDataManager(query)
+        WorkingData.Table.Rows(0).Item(1) = dgvRicerca.SelectedRows(0).Cells(0).Value
         WorkingData.Update()
         ' Set the shared ID back so the detail card reopens on the same animal.
         Shc.SelectedID = localID

@@ -2,7 +2,7 @@ Public Class frmRiproduttori
 
     Private Sub frmRiproduttori_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only administrators can add new animals.
-        If Shc.PermissionType <> wspchk.type.admin Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnAggiungi.Enabled = False
         End If
         Shc.PopolaCombo(cbRazza, "SELECT ID, UCASE(Descrizione) as Descrizione FROM Razze WHERE Abilitato = true ORDER BY Descrizione", True)
@@ -70,7 +70,7 @@ Public Class frmRiproduttori
         If dgvRicerca.SelectedRows.Count = 0 Then Exit Sub
         ' Cells(0) is the hidden ID column.
         Shc.SelectedID = CInt(dgvRicerca.SelectedRows(0).Cells(0).Value)
-        Shc.OpenForm(New frmRiproduttoriDet, frmMDIHome, True)
+        Shc.OpenForm(New frmCuccioliDet, frmMDIHome, True)
     End Sub
 
 End Class

@@ -20,7 +20,7 @@ Public Class frmRiproduttoriAdd
 
         SQL = String.Format(SQL, Me.localID)
 
-        WorkingData = sh.GetDataManager(SQL)
+        WorkingData = DataManagerFactory.GetDataManager(SQL)
 
         Shc.PopolaCombo(cbRazza, "SELECT ID, UCASE(Descrizione) as Descrizione FROM Razze WHERE Abilitato = true ORDER BY Descrizione", True)
 
@@ -76,8 +76,8 @@ Public Class frmRiproduttoriAdd
         ChkSC = String.Format(ChkSC, ChkSN.Replace("'", "''"))
 
 
-        Dim mdm As IDataManager = sh.GetDataManager(ChkSC)
-        conta = CShort(mdm.Dt.Rows(0).Item(0))
+        Dim mdm As IDataManager = DataManagerFactory.GetDataManager(ChkSC)
+        conta = CShort(mdm.Table.Rows(0).Item(0))
         If conta > 0 Then
             MessageBox.Show("ATTENZIONE: il proprietario che si vuole inserire è già presente", "ERRORE", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             Exit Sub

@@ -55,34 +55,34 @@ Public Class frmStatistiche
 
         MySel = "SELECT COUNT(*) AS Conta FROM Soggetti WHERE IDTipo = 1 AND Abilitato = True " & MyStr
 
-        WorkingData = sh.GetDataManager(MySel)
+        WorkingData = DataManagerFactory.GetDataManager(MySel)
 
         ' COUNT(*) returns one row even when nothing matches, so Rows(0) holds 0.
-        ContaCuccioli = CStr(WorkingData.Dt.Rows(0).Item(0))
+        ContaCuccioli = CStr(WorkingData.Table.Rows(0).Item(0))
         lblNCuccioliTot.Text = ContaCuccioli
 
         'Cuccioli venduti
         MySel = "SELECT COUNT(*) AS Conta FROM Soggetti WHERE IDTipo = 1 AND Abilitato = True " & MyStr & " AND IDStato = 3"
 
-        WorkingData = sh.GetDataManager(MySel)
+        WorkingData = DataManagerFactory.GetDataManager(MySel)
 
-        ContaCuccioli = CStr(WorkingData.Dt.Rows(0).Item(0))
+        ContaCuccioli = CStr(WorkingData.Table.Rows(0).Item(0))
         lblNCuccioliVenduti.Text = ContaCuccioli
 
         'Cuccioli rimasti
         MySel = "SELECT COUNT(*) AS Conta FROM Soggetti WHERE IDTipo = 1 AND Abilitato = True " & MyStr & " AND IDStato = 1"
 
-        WorkingData = sh.GetDataManager(MySel)
+        WorkingData = DataManagerFactory.GetDataManager(MySel)
 
-        ContaCuccioli = CStr(WorkingData.Dt.Rows(0).Item(0))
+        ContaCuccioli = CStr(WorkingData.Table.Rows(0).Item(0))
         lblNCucciolRimasti.Text = ContaCuccioli
 
         'Cuccioli Riproduzione
         MySel = "SELECT COUNT(*) AS Conta FROM Soggetti WHERE IDTipo = 2 AND Abilitato = True " & MyStr
 
-        WorkingData = sh.GetDataManager(MySel)
+        WorkingData = DataManagerFactory.GetDataManager(MySel)
 
-        ContaCuccioli = CStr(WorkingData.Dt.Rows(0).Item(0))
+        ContaCuccioli = CStr(WorkingData.Table.Rows(0).Item(0))
         lblNRiproduzione.Text = ContaCuccioli
 
         ' Rebuilt because the dates here filter Accoppiamenti.DataNascita, while the breed filter
@@ -104,9 +104,9 @@ Public Class frmStatistiche
                 "FROM Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina = Soggetti.ID " & _
                 "WHERE Accoppiamenti.[Esito]='GRAVIDA' AND Accoppiamenti.[Abilitato]=True " & MyStr
 
-        WorkingData = sh.GetDataManager(MySel)
+        WorkingData = DataManagerFactory.GetDataManager(MySel)
 
-        ContaCuccioli = CStr(WorkingData.Dt.Rows(0).Item(0))
+        ContaCuccioli = CStr(WorkingData.Table.Rows(0).Item(0))
         lblNCucciolate.Text = ContaCuccioli
 
     End Sub

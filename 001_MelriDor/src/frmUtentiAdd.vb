@@ -9,7 +9,7 @@ Public Class frmUtentiAdd
     ''' </summary>
     Private Sub frmUtentiAdd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'controlli in base al permesso di accesso ai dati per risorsa
-        If Shc.PermissionType <> Shc.PermissionTypes.ReadWrite Then btnSalva.Enabled = False
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then btnSalva.Enabled = False
         'popolamento combo
         Shc.PopolaCombo(cbPermesso, "SELECT ID, UCase(Descrizione) AS Descrizione " & _
         "FROM Permessi " & _
@@ -35,7 +35,7 @@ Public Class frmUtentiAdd
             MessageBox.Show(Valid, "ERRORE", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
         Else
             'apre la sorgente dati
-            WorkingData = DataManager.sh.GetDataManager(LocalSQL)
+            WorkingData = DataManagerFactory.GetDataManager(LocalSQL)
             'inserisce il record
             Dim DataOggi As String = Format(Today, "dd/MM/yyyy")
             WorkingData.Insert( _

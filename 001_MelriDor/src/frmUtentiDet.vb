@@ -42,19 +42,19 @@ Public Class frmUtentiDet
 
         sqlString = String.Format(sqlString, localID)
 
-        WorkingData = DataManager.sh.GetDataManager(sqlString)
+        WorkingData = DataManagerFactory.GetDataManager(sqlString)
 
         'Riempimento dei combobox
 
         MelriDor.Shc.PopolaCombo(cbPermesso, "SELECT ID, UCase(Descrizione) AS Descrizione FROM Permessi ORDER BY Descrizione", True)
         ''####################################################################
         ''Database binding
-        tbCognome.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(1).ColumnName))
-        tbNome.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(2).ColumnName))
-        tbUserID.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(3).ColumnName))
-        tbPWD.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(4).ColumnName))
-        cbPermesso.DataBindings.Add(New Binding("SelectedValue", WorkingData.Dt, WorkingData.Dt.Columns(5).ColumnName))
-        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Dt, WorkingData.Dt.Columns(6).ColumnName))
+        tbCognome.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(1).ColumnName))
+        tbNome.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(2).ColumnName))
+        tbUserID.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(3).ColumnName))
+        tbPWD.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(4).ColumnName))
+        cbPermesso.DataBindings.Add(New Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns(5).ColumnName))
+        tbNote.DataBindings.Add(New Binding("Text", WorkingData.Table, WorkingData.Table.Columns(6).ColumnName))
 
         ''#################################################################################
 
@@ -89,7 +89,7 @@ Public Class frmUtentiDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         Dim sqlstr As String
         sqlstr = "SELECT Utenti.ID, Utenti.Attivo, Utenti.Eliminato FROM Utenti WHERE Utenti.ID = " & localID
-        WorkingData = DataManager.sh.GetDataManager(sqlstr)
+        WorkingData = DataManagerFactory.GetDataManager(sqlstr)
 
         Dim queryResult As DialogResult
         queryResult = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
@@ -98,8 +98,8 @@ Public Class frmUtentiDet
             Exit Sub
         End If
 
-        WorkingData.Dt.Rows(0).Item("Attivo") = False
-        WorkingData.Dt.Rows(0).Item("Eliminato") = True
+        WorkingData.Table.Rows(0).Item("Attivo") = False
+        WorkingData.Table.Rows(0).Item("Eliminato") = True
 
         WorkingData.Update()
 
@@ -186,13 +186,13 @@ Public Class frmUtentiDet
             'modifica del valore nel database
             Dim sqlTxt As String
             sqlTxt = "SELECT ID, Nome, Cognome, UserID, Pwd, IDPermesso, Annotazioni FROM Utenti WHERE ID = " & localID
-            TmpData = DataManager.sh.GetDataManager(sqlTxt)
-            TmpData.Dt.Rows(0).Item(1) = tbNome.Text
-            TmpData.Dt.Rows(0).Item(2) = tbCognome.Text
-            TmpData.Dt.Rows(0).Item(3) = tbUserID.Text
-            TmpData.Dt.Rows(0).Item(4) = tbPWD.Text
-            TmpData.Dt.Rows(0).Item(5) = cbPermesso.SelectedValue
-            TmpData.Dt.Rows(0).Item(6) = tbNote.Text
+            TmpData = DataManagerFactory.GetDataManager(sqlTxt)
+            TmpData.Table.Rows(0).Item(1) = tbNome.Text
+            TmpData.Table.Rows(0).Item(2) = tbCognome.Text
+            TmpData.Table.Rows(0).Item(3) = tbUserID.Text
+            TmpData.Table.Rows(0).Item(4) = tbPWD.Text
+            TmpData.Table.Rows(0).Item(5) = cbPermesso.SelectedValue
+            TmpData.Table.Rows(0).Item(6) = tbNote.Text
             TmpData.Update()
 
         End If

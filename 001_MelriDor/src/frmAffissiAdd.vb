@@ -1,0 +1,3 @@
+Public Class frmAffissiAdd
+    Inherits frmModello
+End Class

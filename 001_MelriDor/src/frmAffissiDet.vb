@@ -1,0 +1,3 @@
+Public Class frmAffissiDet
+    Inherits frmModello
+End Class

@@ -1,0 +1,3 @@
+Public Class frmCuccioli
+    Inherits frmModello
+End Class

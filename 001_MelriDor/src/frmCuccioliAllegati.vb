@@ -1,0 +1,3 @@
+Public Class frmCuccioliAllegati
+    Inherits frmModello
+End Class

@@ -1,0 +1,3 @@
+Public Class frmProprietariAdd
+    Inherits frmModello
+End Class

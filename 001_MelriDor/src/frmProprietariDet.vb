@@ -1,0 +1,3 @@
+Public Class frmProprietariDet
+    Inherits frmModello
+End Class

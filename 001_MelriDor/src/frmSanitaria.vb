@@ -1,0 +1,3 @@
+Public Class frmSanitaria
+    Inherits frmModello
+End Class

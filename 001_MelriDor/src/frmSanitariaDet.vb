@@ -1,0 +1,3 @@
+Public Class frmSanitariaDet
+    Inherits frmModello
+End Class
