@@ -9,6 +9,8 @@ Imports MySqlConnector
 ''' </summary>
 Public MustInherit Class Ui
     Private Const Server As String = "Server=127.0.0.1;Port=3306;User ID=melridor;Password=melridor;CharSet=utf8mb4"
+    ' Another name keeps two checkouts' test runs apart on one server.
+    Private Shared ReadOnly Database As String = If(Environment.GetEnvironmentVariable("MELRIDOR_TEST_DB"), "melridor_test")
     Private Shared ReadOnly Work As New BlockingCollection(Of Action)
     Private Shared UiThread As Thread
     ''' <summary>The texts of the message boxes answered so far in this test.</summary>
@@ -17,14 +19,14 @@ Public MustInherit Class Ui
     Protected Sub New()
         Using Cn As New MySqlConnection(Server)
             Cn.Open()
-            Dim Sql As String = "DROP DATABASE IF EXISTS melridor_test; CREATE DATABASE melridor_test; USE melridor_test; " & _
+            Dim Sql As String = String.Format("DROP DATABASE IF EXISTS {0}; CREATE DATABASE {0}; USE {0}; ", Database) & _
                                 File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
             Using Cmd As New MySqlCommand(Sql, Cn)
                 Cmd.ExecuteNonQuery()
             End Using
         End Using
         DataManagerFactory.LocalDbType = DataManagerFactory.DbType.MySql
-        DataManagerFactory.ConnectionString = Server & ";Database=melridor_test"
+        DataManagerFactory.ConnectionString = Server & ";Database=" & Database
         Shc.PermissionType = 1
         Shc.SelectedID = 0
         Shc.SelectedID2 = 0
