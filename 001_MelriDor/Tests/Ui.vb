@@ -5,7 +5,7 @@ Imports MySqlConnector
 
 ''' <summary>
 ''' Base of the screen tests: a fresh melridor_test database from db/schema.sql, the library pointed at
-''' it as the program's start-up does, and every step on one UI thread, where message boxes are answered.
+''' it as the program's start-up does, and every step on one UI thread, where message boxes and file dialogs are answered.
 ''' </summary>
 Public MustInherit Class Ui
     Private Const Server As String = "Server=127.0.0.1;Port=3306;User ID=melridor;Password=melridor;CharSet=utf8mb4"
@@ -75,6 +75,10 @@ Public MustInherit Class Ui
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                ' A file dialog is answered through its own buttons, on the FileName the test gave it.
+                Dim Button As IButtonControl = If(Answer = DialogResult.OK, f.AcceptButton, f.CancelButton)
+                Button.PerformClick()
             End If
         Next
     End Sub
