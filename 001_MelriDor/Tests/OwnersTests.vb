@@ -109,6 +109,18 @@ Public Class OwnersTests
     End Sub
 
     <Fact>
+    Public Sub AnnullaShowsTheStoredValuesAgain()
+        Run(Sub()
+                Dim Det As frmProprietariDet = Scheda("ROSSI")
+                Det.btnModifica.PerformClick()
+                Det.tbCitta.Text = "Lecce"
+                Det.btnAnnulla.PerformClick()
+                Assert.Equal("Roma", Det.tbCitta.Text)
+                Assert.True(Det.tbCitta.ReadOnly)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EliminaDisablesTheOwnerAndReturnsToTheList()
         Run(Sub()
                 Scheda("BIANCHI").btnElimina.PerformClick()

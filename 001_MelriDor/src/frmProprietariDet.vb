@@ -60,7 +60,11 @@ Public Class frmProprietariDet
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
-        BM.CancelCurrentEdit()
+        ' The stored values come back, in the row and on screen.
+        WorkingData.Table.RejectChanges()
+        For Each b As Binding In BM.Bindings
+            b.ReadValue()
+        Next
         Modifica(False)
     End Sub
 
