@@ -489,6 +489,7 @@ ef:
         Dim ToCheck As String
         Dim i As Integer
         Dim CurAlf() As String
+        Try
         Lot = Right(ToBeChecked, 2)
         ToCheck = GetKey()
         If Lot = CInt(Right(ToCheck, 2)) Then
@@ -498,6 +499,9 @@ ef:
         ToBeChecked = UCase(ToBeChecked)
         Alf = Alfabeti(Lot)
         CurAlf = Split(Alf, ",")
+        Catch
+            Return False
+        End Try
         For i = 1 To 23
             TempCode &= GetCharFromChar(Mid(ToBeChecked, i, 1), CurAlf)
         Next
