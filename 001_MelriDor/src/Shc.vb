@@ -96,7 +96,7 @@ Public Class Shc
     If AddEmptyRow = True Then
       ' The extra row has value 0 and empty text, and the query is run again with that row
       ' prepended by UNION.
-      myQuery = String.Format("SELECT 0 as {0}, '' as {1} FROM {2} UNION ", man.Table.Columns(0).ColumnName, man.Table.Columns(1).ColumnName, Split(myQuery)(ind + 1)) + myQuery
+      myQuery = String.Format("SELECT 0 as {0}, '' as {1} FROM {2} UNION ", man.Table.Columns(0).ColumnName, man.Table.Columns(1).ColumnName, strArr(ind + 1)) + myQuery
     End If
     man = DataManagerFactory.GetDataManager(myQuery)
 
