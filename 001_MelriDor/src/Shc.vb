@@ -209,13 +209,13 @@ Public Class Shc
 
   Public Shared Sub SettaDate(ByRef TargetRow As DataRow, ByVal SourceRow As DataRow, ByVal ParamArray FieldsName() As String)
     Dim Field As String
+    Dim Values() As Object = SourceRow.ItemArray
 
     For Each Field In FieldsName
-      ' The source row itself is rewritten before being copied, so the caller sees the converted
-      ' values there too.
-      SourceRow(Field) = SetData(SourceRow(Field))
+      ' The source row keeps its dd/mm/yyyy texts, so a second save converts them again.
+      Values(SourceRow.Table.Columns(Field).Ordinal) = SetData(SourceRow(Field))
     Next
-    TargetRow.ItemArray = SourceRow.ItemArray
+    TargetRow.ItemArray = Values
   End Sub
 
   Public Shared Function ConfigData(ByVal fieldName As String) As String

@@ -57,7 +57,7 @@ Public Class frmRelProprietario
         End If
 
         '---------CARICAMENTO---------
-        Shc.PopolaGrid(dgvRicerca, "SELECT ID, UCase(Proprietari.Cognome+' '+Proprietari.NOME) AS NOME, UCase(CodFisc) AS CodFisc, UCase(Citta) AS CITTA, UCase(Provincia) AS PROVINCIA FROM Proprietari WHERE Abilitato = True " & filtri & " ORDER BY Cognome, Nome")
+        Shc.PopolaGrid(dgvRicerca, "SELECT ID, UCase(Proprietari.Cognome+' '+Proprietari.NOME) AS NOME, UCase(CodFisc) AS CodFisc, UCase(Citta) AS CITTA, UCase((SELECT Sigla FROM Province WHERE ID = Provincia)) AS PROVINCIA FROM Proprietari WHERE Abilitato = True " & filtri & " ORDER BY Cognome, Nome")
 
         dgvRicerca.Columns(0).Visible = False
         dgvRicerca.Columns(1).Width = 200
