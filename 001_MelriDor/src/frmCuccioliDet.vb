@@ -250,7 +250,7 @@ Public Class frmCuccioliDet
 
     Private Sub btnCartella_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCartella.Click
         Shc.SelectedID = localID
-        Shc.OpenForm(New frmSanitariaDet(), frmMDIHome, True)
+        Shc.OpenForm(New frmSanitaria(), frmMDIHome, True)
     End Sub
 
     Private Sub tbProprietario_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbProprietario.DoubleClick
