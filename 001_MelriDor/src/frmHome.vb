@@ -368,7 +368,7 @@ Public Class frmHome
 
         If PermissionType = 1 Then
             Try
-                btnEliminaModA.Enabled = True
+                btnEliminaModA.Enabled = dgvModA.SelectedRows.Count > 0
             Catch ex As Exception
                 btnEliminaModA.Enabled = False
             End Try
@@ -380,7 +380,7 @@ Public Class frmHome
 
         If PermissionType = 1 Then
             Try
-                btnEliminaModB.Enabled = True
+                btnEliminaModB.Enabled = dgvModB.SelectedRows.Count > 0
             Catch ex As Exception
                 btnEliminaModB.Enabled = False
             End Try
@@ -392,7 +392,7 @@ Public Class frmHome
 
         If PermissionType = 1 Then
             Try
-                btnEliminaSv.Enabled = True
+                btnEliminaSv.Enabled = dgvSverminazioni.SelectedRows.Count > 0
             Catch ex As Exception
                 btnEliminaSv.Enabled = False
             End Try
@@ -404,7 +404,7 @@ Public Class frmHome
 
         If PermissionType = 1 Then
             Try
-                btnEliminaVac.Enabled = True
+                btnEliminaVac.Enabled = dgvVaccinazioni.SelectedRows.Count > 0
             Catch ex As Exception
                 btnEliminaVac.Enabled = False
             End Try
@@ -416,7 +416,7 @@ Public Class frmHome
 
         If PermissionType = 1 Then
             Try
-                btnEliminaVarie.Enabled = True
+                btnEliminaVarie.Enabled = dgvVarie.SelectedRows.Count > 0
             Catch ex As Exception
                 btnEliminaVarie.Enabled = False
             End Try
