@@ -25,7 +25,7 @@ Public Class frmAccoppiamentiAdd
         End If
 
         Dim QST As String = "SELECT ID, IDFemmina, IDMaschio, DataCaloreI, DataCaloreF, DataAccoppiamentoI, " & _
-                            "DataAccoppiamentoF, UCase(Nota) as NOTA, Abilitato FROM Accoppiamenti " & _
+                            "DataAccoppiamentoF, Nota as NOTA, Abilitato FROM Accoppiamenti " & _
                             "WHERE ID = {0}"
         QST = String.Format(QST, localID)
 

@@ -94,7 +94,7 @@ Public Class frmAccoppiamentiDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         ' elimina record
         Dim query As String = "SELECT ID, Abilitato FROM Accoppiamenti WHERE ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(query)
+        TmpData = DataManagerFactory.GetDataManager(query)
 
         Dim risp As DialogResult = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", _
                                                       "Eliminazione Record", MessageBoxButtons.YesNo, _
@@ -104,8 +104,8 @@ Public Class frmAccoppiamentiDet
         End If
         ' Deletion is soft: the row stays and Abilitato is set to False. The record is fetched
         ' before the question is asked, and Rows(0) assumes it exists.
-        WorkingData.Table.Rows(0).Item("Abilitato") = False
-        WorkingData.Update()
+        TmpData.Table.Rows(0).Item("Abilitato") = False
+        TmpData.Update()
 
         OpenForm(New frmAccoppiamenti, My.Forms.frmMDIHome, True)
     End Sub
@@ -183,7 +183,7 @@ Public Class frmAccoppiamentiDet
 
             'Salva i dati
             Const query As String = "SELECT ID, IDFemmina, IDMaschio, DataCaloreI,DataCaloreF, DataAccoppiamentoI, DataAccoppiamentoF, " & _
-                "Esito, DataNascita, NMaschi, NFemmine, NMorti, Cesareo, UCase(Nota) as NOTA, Abilitato " & _
+                "Esito, DataNascita, NMaschi, NFemmine, NMorti, Cesareo, Nota as NOTA, Abilitato " & _
                 "FROM Accoppiamenti WHERE ID = {0}"
             TmpData = DataManagerFactory.GetDataManager(String.Format(query, localID))
             ' The save rereads the record by localID into TmpData and writes through that table.
