@@ -60,7 +60,7 @@ Public Class frmAccoppiamentiAdd
             errore = errore & vbCrLf & "Il campo <DATA FINE CALORE> deve essere una data (gg/mm/aaaa)"
         End If
 
-        If cbStallone.SelectedValue < 1 Then errore = "Il campo <STALLONE> deve essere compilato"
+        If cbStallone.SelectedValue < 1 Then errore = errore & vbCrLf & "Il campo <STALLONE> deve essere compilato"
 
         If tbDataAccoppiamentoI.Text <> "" And IsDate(tbDataAccoppiamentoI.Text) = False Then
             errore = errore & vbCrLf & "Il campo <DATA PRIMA MONTA> deve essere una data (gg/mm/aaaa)"
