@@ -45,7 +45,7 @@ Public Class frmRazzeAdd
         Dim sql As String
         ' This set is where Insert adds the new breed; the new row is also given ID 0 when it is
         ' inserted.
-        sql = "SELECT ID, IDAffisso, UCase(Descrizione) as Descrizione, UCase(Nota) as Nota, Abilitato FROM Razze WHERE ID = 0"
+        sql = "SELECT ID, IDAffisso, Descrizione as Descrizione, Nota as Nota, Abilitato FROM Razze WHERE ID = 0"
 
         sql = String.Format(sql, localID)
         'carico nella variabile workingdata l'istruzione

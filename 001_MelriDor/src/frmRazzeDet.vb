@@ -45,9 +45,8 @@ Public Class frmRazzeDet
 
         tbNote.ReadOnly = True
         tbNote.BackColor = Color.FromArgb(225, 210, 185)
-        ' Changing Position ends the pending edit, so the typed values reach the row before Update
-        ' writes them; with one row loaded it stays on that row.
-        BM.Position += 1
+        ' Ending the pending edit brings the typed values into the row before Update writes them.
+        BM.EndCurrentEdit()
 
         WorkingData.Update()
     End Sub
@@ -76,6 +75,8 @@ Public Class frmRazzeDet
         Else
             ' The query loads at most the one row for localID; the record is only marked disabled,
             ' not removed from Razze.
+            ' Edits the bound controls left in the row are dropped; a pending edit would keep Abilitato from being saved.
+            WorkingData.Table.RejectChanges()
             WorkingData.Table.Rows(0).Item("Abilitato") = False
             WorkingData.Update()
             Shc.OpenForm(New frmRazze, frmMDIHome, True)
@@ -92,7 +93,7 @@ Public Class frmRazzeDet
         End If
 
         Dim sqlComm As String = _
-        "SELECT ID, IDAffisso, UCase(Descrizione) as Razza, UCase(Nota) as Nota, Abilitato FROM Razze WHERE ID = {0}"
+        "SELECT ID, IDAffisso, Descrizione as Razza, Nota as Nota, Abilitato FROM Razze WHERE ID = {0}"
 
         localID = Shc.SelectedID
         sqlComm = String.Format(sqlComm, localID)
@@ -108,6 +109,7 @@ Public Class frmRazzeDet
         ' Columns are taken by index from the SELECT: 1 is IDAffisso, 2 Razza, 3 Nota, so changing
         ' the query's column order breaks these bindings.
         tbRazza.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Table, WorkingData.Table.Columns.Item(2).ColumnName))
+        lblTitNome.DataBindings.Add("Text", WorkingData.Table, "Razza")
         cbAffisso.DataBindings.Add(New Windows.Forms.Binding("SelectedValue", WorkingData.Table, WorkingData.Table.Columns.Item(1).ColumnName))
         tbNote.DataBindings.Add(New Windows.Forms.Binding("Text", WorkingData.Table, WorkingData.Table.Columns.Item(3).ColumnName))
     End Sub
