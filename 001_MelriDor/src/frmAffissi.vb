@@ -33,7 +33,7 @@ Public Class frmAffissi
     End Sub
     Private Sub dgvRicerca_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRicerca.SelectionChanged
         Dim idAffisso As Integer = 0
-        Dim qry As String = "SELECT ID, IDAffisso, UCase(Descrizione) AS DESCRIZIONE, Abilitato FROM Razze WHERE IDAffisso = {0}"
+        Dim qry As String = "SELECT ID, IDAffisso, UCase(Descrizione) AS DESCRIZIONE, Abilitato FROM Razze WHERE IDAffisso = {0} AND Abilitato = True"
 
         Try
             ' An empty selection throws on SelectedRows(0); the empty Catch leaves idAffisso at 0
