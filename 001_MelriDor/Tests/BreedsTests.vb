@@ -36,6 +36,7 @@ Public Class BreedsTests
                 AffixesTests.Type(Det.cbAffisso, "DEL PERO")
                 AffixesTests.Type(Det.tbNote, "PELO CORTO")
                 AffixesTests.Click(Det.btnSalva)
+                Assert.Equal("BASSOTTO", Det.lblTitNome.Text)
             End Sub)
         Assert.Equal("2 BASSOTTO PELO CORTO", Scalar("SELECT CONCAT_WS(' ', IDAffisso, Descrizione, Nota) FROM Razze"))
         Run(Sub()

@@ -49,6 +49,7 @@ Public Class frmRazzeDet
         BM.EndCurrentEdit()
 
         WorkingData.Update()
+        lblTitNome.Text = tbRazza.Text
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
