@@ -4,9 +4,11 @@ Imports System.IO
 Public Class AttachmentsTests
     Inherits Ui
 
-    Private ReadOnly Png As String = Path.Combine(Path.GetTempPath(), "attachments-cane.png")
+    Private ReadOnly Png As String = Path.Combine(Path.GetTempPath(), "melridor-allegati", "cane.png")
 
     Public Sub New()
+        ' A folder of its own keeps the file dialog's listing short.
+        Directory.CreateDirectory(Path.GetDirectoryName(Png))
         Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso) VALUES (1, 'Fido', 'M')")
         Using B As New Bitmap(40, 30)
             B.Save(Png, Imaging.ImageFormat.Png)

@@ -42,6 +42,8 @@ Public MustInherit Class Ui
     Protected Sub Run(ByVal Action As Action, Optional ByVal Answer As DialogResult = DialogResult.OK)
         If UiThread Is Nothing Then
             UiThread = New Thread(Sub()
+                                      ' A fault in a handler fails the test instead of waiting behind an error window.
+                                      Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                                       For Each a As Action In Work.GetConsumingEnumerable()
                                           a()
                                       Next
@@ -70,13 +72,17 @@ Public MustInherit Class Ui
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
+    Private ReadOnly Ticks As New Dictionary(Of Form, Integer)
+
     Private Sub AnswerMessageBoxes(ByVal Answer As DialogResult)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) w.Visible).ToList()
+            Ticks(f) = If(Ticks.ContainsKey(f), Ticks(f), 0) + 1
+            If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
-            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
-                ' A file dialog is answered through its own buttons, on the FileName the test gave it.
+            ElseIf f.GetType().Name = "DialogForm" AndAlso Ticks(f) Mod 10 = 0 Then
+                ' A file dialog is answered through its own buttons, on the FileName the test gave it, every
+                ' half second: a click while it opens is lost, one while it closes breaks it.
                 Dim Button As IButtonControl = If(Answer = DialogResult.OK, f.AcceptButton, f.CancelButton)
                 Button.PerformClick()
             End If
