@@ -107,4 +107,12 @@ Public Class PuppiesTests
             End Sub)
         Assert.Equal(1, CInt(Scalar("SELECT IDProprietario FROM Soggetti WHERE ID = 2")))
     End Sub
+    <Fact>
+    Public Sub AReadOnlyUserCannotChangeDeleteAssignOrMoveToBreeding()
+        Shc.PermissionType = 2
+        Run(Sub()
+                Dim Det As frmCuccioliDet = OpenPuppy()
+                Assert.False(Det.btnModifica.Enabled Or Det.btnElimina.Enabled Or Det.lblAssociaProprietario.Enabled Or Det.lblRiproduzione.Enabled)
+            End Sub)
+    End Sub
 End Class
