@@ -1,13 +1,6 @@
-Imports System.Reflection
 
 Public Class AffixesTests
     Inherits Ui
-
-    ''' <summary>Selects a grid row and double-clicks it as the user does.</summary>
-    Friend Shared Sub DoubleClickRow(ByVal Grid As DataGridView, ByVal Row As Integer)
-        Grid.Rows(Row).Selected = True
-        Grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(1, Row)})
-    End Sub
 
     ''' <summary>Types into a field as the user does: the focus moves there first, validating the field it leaves.</summary>
     Friend Shared Sub Type(ByVal Field As Control, ByVal Text As String)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class BreedersTests
     Inherits Ui
@@ -72,8 +71,7 @@ Public Class BreedersTests
     Public Sub DoubleClickOpensTheBreeder()
         Run(Sub()
                 Dim f As frmRiproduttori = Open(Of frmRiproduttori)()
-                f.dgvRicerca.Rows(0).Selected = True
-                f.dgvRicerca.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.dgvRicerca, {New DataGridViewCellEventArgs(1, 0)})
+                DoubleClickRow(f.dgvRicerca, 0)
                 Assert.Equal("LUNA", DirectCast(Shc.actForm, frmCuccioliDet).tbNome.Text.ToUpper())
             End Sub)
     End Sub

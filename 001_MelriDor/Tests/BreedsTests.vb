@@ -27,7 +27,7 @@ Public Class BreedsTests
         Scalar("INSERT INTO Affissi (ID, Descrizione) VALUES (2, 'DEL PERO'); INSERT INTO Razze (IDAffisso, Descrizione, Nota) VALUES (1, 'BEAGLE', '')")
         Run(Sub()
                 AffixesTests.Home().RazzeToolStripMenuItem.PerformClick()
-                AffixesTests.DoubleClickRow(CType(Shc.actForm, frmRazze).dgvRicerca, 0)
+                DoubleClickRow(CType(Shc.actForm, frmRazze).dgvRicerca, 0)
                 Dim Det As frmRazzeDet = Shc.actForm
                 Assert.Equal("BEAGLE", Det.tbRazza.Text)
                 Assert.Equal("BEAGLE", Det.lblTitNome.Text)

@@ -22,11 +22,6 @@ Public Class HealthTests
         Run(Sub() Global.MelriDor.My.MyProject.Forms.frmMDIHome.Show())
     End Sub
 
-    Private Shared Sub DoppioClick(ByVal Grid As DataGridView, ByVal Row As Integer)
-        Grid.Rows(Row).Selected = True
-        Grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(1, Row)})
-    End Sub
-
     <Fact>
     Public Sub HomeListsTheDueRemindersOpensOneAndTheAdministratorDismissesThem()
         Run(Sub()
@@ -34,7 +29,7 @@ Public Class HealthTests
                 Assert.Equal({2, 1, 2, 1, 1}, {H.dgvModA.Rows.Count, H.dgvModB.Rows.Count, H.dgvSverminazioni.Rows.Count, H.dgvVaccinazioni.Rows.Count, H.dgvVarie.Rows.Count})
                 Assert.Equal("LUNA", H.dgvVaccinazioni.Rows(0).Cells(2).Value)
                 Assert.Equal(Today.AddDays(20), H.dgvVarie.Rows(0).Cells(5).Value)
-                DoppioClick(H.dgvVarie, 0)
+                DoubleClickRow(H.dgvVarie, 0)
                 Assert.Equal("Vaccino", CType(Shc.actForm, frmSanitariaDet).tbDescrizione.Text)
                 Shc.OpenForm(New frmHome, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
             End Sub)
@@ -79,7 +74,7 @@ Public Class HealthTests
                 Global.MelriDor.My.MyProject.Forms.frmMDIHome.SanitariaToolStripMenuItem.PerformClick()
                 Dim L As frmSanitaria = Shc.actForm
                 Assert.Equal(3, L.dgvRicerca.Rows.Count)
-                DoppioClick(L.dgvRicerca, 2)
+                DoubleClickRow(L.dgvRicerca, 2)
                 Dim D As frmSanitariaDet = Shc.actForm
                 D.btnModifica.PerformClick()
                 D.tbDescrizione.Text = "ALTRO"
@@ -118,7 +113,7 @@ Public Class HealthTests
                 Global.MelriDor.My.MyProject.Forms.frmMDIHome.SanitariaToolStripMenuItem.PerformClick()
                 Dim L As frmSanitaria = Shc.actForm
                 Assert.False(L.btnAggiungi.Enabled)
-                DoppioClick(L.dgvRicerca, 0)
+                DoubleClickRow(L.dgvRicerca, 0)
                 Dim D As frmSanitariaDet = Shc.actForm
                 Assert.False(D.btnModifica.Enabled Or D.btnElimina.Enabled)
                 Shc.OpenForm(New frmHome, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)

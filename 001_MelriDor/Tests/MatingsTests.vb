@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class MatingsTests
     Inherits Ui
@@ -21,10 +20,6 @@ Public Class MatingsTests
     Private Shared Function Names(ByVal Grid As DataGridView) As String()
         Return CType(Grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))).ToArray()
     End Function
-
-    Private Shared Sub DoubleClick(ByVal Grid As DataGridView)
-        Grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(1, 0)})
-    End Sub
 
     ''' <summary>Types into a bound field and leaves it, which writes the text to the bound row.</summary>
     Private Shared Sub Enter(ByVal Field As Control, ByVal Text As String)
@@ -78,7 +73,7 @@ Public Class MatingsTests
     Public Sub GravidaUnlocksTheBirthFieldsAndThePuppiesButtonAndTheChangeIsSaved()
         Run(Sub()
                 Dim List As frmAccoppiamenti = Open(New frmAccoppiamenti)
-                DoubleClick(List.dgvRicerca)
+                DoubleClickRow(List.dgvRicerca, 0)
                 Dim Det As frmAccoppiamentiDet = Shc.actForm
                 Assert.False(Det.btnCuccioli.Enabled)
                 Det.btnModifica.PerformClick()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class OwnersTests
     Inherits Ui
@@ -28,8 +27,7 @@ Public Class OwnersTests
     Private Shared Function Scheda(ByVal Cognome As String) As frmProprietariDet
         Dim Grid As DataGridView = Lista().dgvRicerca
         Dim Riga As Integer = Array.IndexOf(Colonna(Grid, 1), Cognome)
-        Grid.CurrentCell = Grid.Rows(Riga).Cells(1)
-        Grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(1, Riga)})
+        DoubleClickRow(Grid, Riga)
         Return CType(Shc.actForm, frmProprietariDet)
     End Function
 

@@ -16,11 +16,6 @@ Public Class PuppiesTests
         Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
     End Sub
 
-    Private Shared Sub DoubleClickFirstRow(ByVal Grid As DataGridView)
-        Grid.Rows(0).Selected = True
-        Raise(Grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
-    End Sub
-
     Private Shared Function OpenPuppy() As frmCuccioliDet
         Shc.SelectedID = 2
         Shc.OpenForm(New frmCuccioliDet, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
@@ -34,7 +29,7 @@ Public Class PuppiesTests
                 Dim List As frmCuccioli = Shc.actForm
                 Assert.Equal(1, List.dgvRicerca.Rows.Count)
                 Assert.Equal({2, "BOVARO", "FIDO", "M", "01/03/2025"}, List.dgvRicerca.Rows(0).Cells.Cast(Of DataGridViewCell).Take(5).Select(Function(c) c.Value))
-                DoubleClickFirstRow(List.dgvRicerca)
+                DoubleClickRow(List.dgvRicerca, 0)
                 Assert.Equal("FIDO", CType(Shc.actForm, frmCuccioliDet).tbNome.Text)
             End Sub)
     End Sub
@@ -44,7 +39,7 @@ Public Class PuppiesTests
         Run(Sub()
                 Global.MelriDor.My.MyProject.Forms.frmMDIHome.RiproduttoriToolStripMenuItem.PerformClick()
                 Dim List As frmRiproduttori = Shc.actForm
-                DoubleClickFirstRow(List.dgvRicerca)
+                DoubleClickRow(List.dgvRicerca, 0)
                 Dim Det As frmCuccioliDet = Shc.actForm
                 Det.btnModifica.PerformClick()
                 Det.tbNascita.Text = "31/02/2020"

@@ -89,6 +89,13 @@ Public MustInherit Class Ui
         Next
     End Sub
 
+    ''' <summary>Double-clicks a grid's row as a user does: the row becomes the current one, then CellDoubleClick.</summary>
+    Protected Shared Sub DoubleClickRow(ByVal Grid As DataGridView, ByVal Row As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(1)
+        Grid.Rows(Row).Selected = True
+        Grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New DataGridViewCellEventArgs(1, Row)})
+    End Sub
+
     ''' <summary>The first column of the first row of a query on the test database.</summary>
     Protected Shared Function Scalar(ByVal Sql As String) As Object
         Return DataManagerFactory.GetDataManager("SELECT 1").ExecuteScalar(Sql)

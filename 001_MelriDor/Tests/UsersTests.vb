@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class UsersTests
     Inherits Ui
@@ -18,8 +17,7 @@ Public Class UsersTests
 
     ''' <summary>Double-clicks the list's row as a user would; the detail screen opened is returned.</summary>
     Private Shared Function OpenRow(ByVal List As frmUtenti, ByVal Row As Integer) As frmUtentiDet
-        List.dgvRicerca.CurrentCell = List.dgvRicerca.Rows(Row).Cells(1)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List.dgvRicerca, {New DataGridViewCellEventArgs(1, Row)})
+        DoubleClickRow(List.dgvRicerca, Row)
         Return Shc.actForm
     End Function
 
