@@ -9,12 +9,6 @@ Public Class BreedersTests
             "(1, 'Fido', 'M', '333', 0, TRUE, TRUE, 1), (1, 'Vecchia', 'F', '444', 0, TRUE, FALSE, 2)")
     End Sub
 
-    Private Shared Function Open(Of T As {frmModello, New})() As T
-        Global.MelriDor.My.MyProject.Forms.frmMDIHome.Show()
-        Shc.OpenForm(New T, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
-        Return Shc.actForm
-    End Function
-
     Private Shared Function Search(ByVal f As frmRiproduttori) As String
         f.btnCerca.PerformClick()
         Return String.Join(",", f.dgvRicerca.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value))

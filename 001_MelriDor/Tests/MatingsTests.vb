@@ -11,12 +11,6 @@ Public Class MatingsTests
                Format(Today.AddDays(-10), "yyyyMMdd") & "), (2, 4, 3, " & Format(Today.AddDays(-200), "yyyyMMdd") & ")")
     End Sub
 
-    Private Shared Function Open(ByVal Screen As frmModello) As frmModello
-        Global.MelriDor.My.MyProject.Forms.frmMDIHome.Show()
-        Shc.OpenForm(Screen, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
-        Return Screen
-    End Function
-
     Private Shared Function Names(ByVal Grid As DataGridView) As String()
         Return CType(Grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))).ToArray()
     End Function
@@ -30,7 +24,7 @@ Public Class MatingsTests
     <Fact>
     Public Sub ListShowsTheLast180DaysAndSearchesByTheFemaleOrTheMale()
         Run(Sub()
-                Dim List As frmAccoppiamenti = Open(New frmAccoppiamenti)
+                Dim List As frmAccoppiamenti = Open(Of frmAccoppiamenti)()
                 Assert.Equal({"LUNA"}, Names(List.dgvRicerca))
                 List.chkGiorno.Checked = False
                 List.btnCerca.PerformClick()
@@ -45,7 +39,7 @@ Public Class MatingsTests
     <Fact>
     Public Sub AddListsStudsOfTheFemalesBreedAndSavesTheMatingWithItsNote()
         Run(Sub()
-                Dim Add As frmAccoppiamentiAdd = Open(New frmAccoppiamentiAdd)
+                Dim Add As frmAccoppiamentiAdd = Open(Of frmAccoppiamentiAdd)()
                 Add.cbFattrice.SelectedValue = 4
                 Assert.Equal({"", "GOLDEN - MAX - 003"}, CType(Add.cbStallone.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(1))))
                 Add.cbStallone.SelectedValue = 3
@@ -60,7 +54,7 @@ Public Class MatingsTests
     <Fact>
     Public Sub AddRefusesAMissingFemaleOrStudAndABadDateInOneMessage()
         Run(Sub()
-                Dim Add As frmAccoppiamentiAdd = Open(New frmAccoppiamentiAdd)
+                Dim Add As frmAccoppiamentiAdd = Open(Of frmAccoppiamentiAdd)()
                 Add.tbDataCaloreI.Text = "ABC"
                 Add.btnSalva.PerformClick()
             End Sub)
@@ -72,7 +66,7 @@ Public Class MatingsTests
     <Fact>
     Public Sub GravidaUnlocksTheBirthFieldsAndThePuppiesButtonAndTheChangeIsSaved()
         Run(Sub()
-                Dim List As frmAccoppiamenti = Open(New frmAccoppiamenti)
+                Dim List As frmAccoppiamenti = Open(Of frmAccoppiamenti)()
                 DoubleClickRow(List.dgvRicerca, 0)
                 Dim Det As frmAccoppiamentiDet = Shc.actForm
                 Assert.False(Det.btnCuccioli.Enabled)
@@ -95,7 +89,7 @@ Public Class MatingsTests
         Dim Det As frmAccoppiamentiDet = Nothing
         Run(Sub()
                 Shc.SelectedID = 1
-                Det = Open(New frmAccoppiamentiDet)
+                Det = Open(Of frmAccoppiamentiDet)()
                 Det.btnElimina.PerformClick()
             End Sub, DialogResult.No)
         Run(Sub()
@@ -115,7 +109,7 @@ Public Class MatingsTests
         Dim Litter As frmAccoppiamentiCuccioli = Nothing
         Run(Sub()
                 Shc.SelectedID = 1
-                CType(Open(New frmAccoppiamentiDet), frmAccoppiamentiDet).btnCuccioli.PerformClick()
+                Open(Of frmAccoppiamentiDet)().btnCuccioli.PerformClick()
                 CType(Shc.actForm, frmAccoppiamentiCuccioli).btnAggiungi.PerformClick()
                 Dim Add As frmAccoppiamentiCuccioliAdd = Shc.actForm
                 Assert.Equal("05/12/2026", Add.tbNascita.Text)
@@ -136,7 +130,7 @@ Public Class MatingsTests
         Scalar("INSERT INTO Proprietari (ID, Cognome, Nome, CodFisc, Indirizzo, Citta, Provincia) VALUES (1, 'Rossi', 'Mario', 'RSSMRA', 'Via Roma 1', 'Roma', 16)")
         Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso, IDProprietario, IDAccoppiamento) VALUES (1, 'PRIMO', 'M', 1, 1), (1, 'SECONDA', 'F', 0, 1)")
         Run(Sub()
-                Dim List As frmAccoppiamenti = Open(New frmAccoppiamenti)
+                Dim List As frmAccoppiamenti = Open(Of frmAccoppiamenti)()
                 List.btnReport.PerformClick()
                 Dim Report As frmCucciolateDet = Shc.actForm
                 Assert.StartsWith("REX - MICROCHIP: 002", Report.lnkPadre.Text)
@@ -153,18 +147,18 @@ Public Class MatingsTests
     Public Sub AReadOnlyUserFindsAddChangeAndDeleteDisabled()
         Shc.PermissionType = 2
         Run(Sub()
-                Assert.False(CType(Open(New frmAccoppiamenti), frmAccoppiamenti).btnAggiungi.Enabled)
-                Assert.False(CType(Open(New frmAccoppiamentiAdd), frmAccoppiamentiAdd).btnSalva.Enabled)
+                Assert.False(Open(Of frmAccoppiamenti)().btnAggiungi.Enabled)
+                Assert.False(Open(Of frmAccoppiamentiAdd)().btnSalva.Enabled)
                 Shc.SelectedID = 1
-                Dim Det As frmAccoppiamentiDet = Open(New frmAccoppiamentiDet)
+                Dim Det As frmAccoppiamentiDet = Open(Of frmAccoppiamentiDet)()
                 Assert.False(Det.btnModifica.Enabled Or Det.btnElimina.Enabled)
                 Shc.SelectedID = 1
                 Shc.SelectedID2 = 1
-                Dim Litter As frmAccoppiamentiCuccioli = Open(New frmAccoppiamentiCuccioli)
+                Dim Litter As frmAccoppiamentiCuccioli = Open(Of frmAccoppiamentiCuccioli)()
                 Assert.False(Litter.btnAggiungi.Enabled Or Litter.btnEliminaA.Enabled)
                 Shc.SelectedID = 1
                 Shc.SelectedID2 = 1
-                Assert.False(CType(Open(New frmAccoppiamentiCuccioliAdd), frmAccoppiamentiCuccioliAdd).btnSalva.Enabled)
+                Assert.False(Open(Of frmAccoppiamentiCuccioliAdd)().btnSalva.Enabled)
             End Sub)
     End Sub
 End Class

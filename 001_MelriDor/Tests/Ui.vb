@@ -89,6 +89,13 @@ Public MustInherit Class Ui
         Next
     End Sub
 
+    ''' <summary>Opens a screen inside the main window, as the screens open one another.</summary>
+    Protected Shared Function Open(Of T As {frmModello, New})() As T
+        Global.MelriDor.My.MyProject.Forms.frmMDIHome.Show()
+        Shc.OpenForm(New T, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
+        Return Shc.actForm
+    End Function
+
     ''' <summary>Double-clicks a grid's row as a user does: the row becomes the current one, then CellDoubleClick.</summary>
     Protected Shared Sub DoubleClickRow(ByVal Grid As DataGridView, ByVal Row As Integer)
         Grid.CurrentCell = Grid.Rows(Row).Cells(1)
