@@ -29,4 +29,25 @@ Public Class LoginTests
         Assert.Equal({"Credenziali non accettate!"}, Messages.ToArray())
         Assert.Equal(0, CInt(Scalar("SELECT nAccessi FROM nAccessi WHERE ID = 1")))
     End Sub
+
+    <Fact>
+    Public Sub ExpiredDemoOpensTheActivationAndNotTheMainWindow()
+        Scalar("UPDATE nAccessi SET nAccessi = 60 WHERE ID = 1")
+        Run(Sub()
+                Dim Login As New frmLogin
+                Login.Show()
+                Login.UsernameTextBox.Text = "admin"
+                Login.PasswordTextBox.Text = "admin1"
+                ActivationTests.WhileShown(Sub() Login.OK.PerformClick(),
+                                           Sub(Window)
+                                               Assert.False(Global.MelriDor.My.MyProject.Forms.frmMDIHome.Visible)
+                                               ActivationTests.TypeCode(Window, "ABCDEFGHIJKLMNOPQRSTUVWXY")
+                                               Window.cmdSblocca.PerformClick()
+                                           End Sub)
+                Assert.False(Global.MelriDor.My.MyProject.Forms.frmMDIHome.Visible)
+                Assert.True(Login.Visible)
+            End Sub)
+        Assert.Equal({"Attivazione fallita. Controllare il codice immesso."}, Messages.ToArray())
+        Assert.Equal(60, CInt(Scalar("SELECT nAccessi FROM nAccessi WHERE ID = 1")))
+    End Sub
 End Class

@@ -26,6 +26,10 @@ Public Class frmLogin
                 Dim nAccessiRimanenti As Int16 = New Int16
                 nAccessiRimanenti = 60 - nAccessi
                 MessageBox.Show("ATTENZIONE: rimangono solamente altri " & nAccessiRimanenti & " accessi prima che scada la versione DEMO e sia necessario inserire il codice di attivazione." & vbNewLine & "Per ottenere un codice valido contattare il servizio di supporto del prodotto.", "Attivazione prodotto", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ElseIf dbdemo.DBCheckActivation() = False Then
+                ' The DEMO has expired: the main window opens only once the product is activated.
+                frmActivation.ShowDialog(Me)
+                If dbdemo.DBCheckActivation() = False Then Exit Sub
             End If
 
             frmMDIHome.Show()
