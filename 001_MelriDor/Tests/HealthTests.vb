@@ -64,6 +64,9 @@ Public Class HealthTests
                 D.tbDescrizione.Text = "VACCINO"
                 D.btnSalva.PerformClick()
                 Assert.Equal(2, CType(Shc.actForm, frmSanitaria).dgvRicerca.Rows.Count)
+                ' SANITARIA from the menu lists every animal's records.
+                Global.MelriDor.My.MyProject.Forms.frmMDIHome.SanitariaToolStripMenuItem.PerformClick()
+                Assert.Equal(4, CType(Shc.actForm, frmSanitaria).dgvRicerca.Rows.Count)
             End Sub)
         Assert.Equal("20261201 VACCINO", Scalar("SELECT CONCAT(Data, ' ', Descrizione) FROM Sanitaria WHERE IDSoggetti = 4 AND ID > 3"))
     End Sub

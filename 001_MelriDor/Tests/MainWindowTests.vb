@@ -16,4 +16,17 @@ Public Class MainWindowTests
                 Assert.IsType(Of frmUtenti)(Shc.actForm)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScreenClosedByTheUserOpensAgainFromTheMenu()
+        Run(Sub()
+                Dim Main As frmMDIHome = Global.MelriDor.My.MyProject.Forms.frmMDIHome
+                Main.Show()
+                Main.RazzeToolStripMenuItem.PerformClick()
+                Shc.actForm.Close()
+                Main.RazzeToolStripMenuItem.PerformClick()
+                Assert.IsType(Of frmRazze)(Shc.actForm)
+                Assert.True(Shc.actForm.Visible)
+            End Sub)
+    End Sub
 End Class

@@ -16,8 +16,8 @@ Public Class Shc
   Public Shared Sub OpenForm(ByVal myForm As frmModello, ByVal frmParent As Form)
     Try
       ' actForm is Nothing on the first call, so the exception is swallowed and the form opens;
-      ' later calls with a form of the same type do nothing.
-      If actForm.GetType.Name = myForm.GetType.Name Then
+      ' later calls with a form of the same type do nothing while that form is still open.
+      If Not actForm.IsDisposed And actForm.GetType.Name = myForm.GetType.Name Then
         Exit Sub
       End If
     Catch ex As Exception
@@ -32,7 +32,7 @@ Public Class Shc
 
   Public Shared Sub OpenForm(ByVal myForm As frmModello, ByVal frmParent As Form, ByVal CloseActiveForm As Boolean)
     Try
-      If actForm.GetType.Name = myForm.GetType.Name Then
+      If Not actForm.IsDisposed And actForm.GetType.Name = myForm.GetType.Name Then
         Exit Sub
       End If
     Catch ex As Exception

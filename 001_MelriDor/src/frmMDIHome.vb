@@ -37,6 +37,8 @@ Public Class frmMDIHome
     End Sub
 
     Private Sub SanitariaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SanitariaToolStripMenuItem.Click
+        ' One animal's list is a frmSanitaria too: it is closed, so that the list of all records opens.
+        If TypeOf Shc.actForm Is frmSanitaria Then Shc.actForm.Close()
         Shc.OpenForm(New frmSanitaria, Me, True)
     End Sub
 
