@@ -22,4 +22,19 @@ Public Class StatisticsTests
             End Sub)
         Assert.Equal("2 1 1 1 1", Counts)
     End Sub
+
+    <Fact>
+    Public Sub TheRangeCountsTheBirthsOnItsStartAndEndDates()
+        ' A puppy and a litter born on DATA INIZIO, a puppy born today, the default DATA FINE.
+        Scalar("INSERT INTO Soggetti (ID, Nome, DataNascita, IDTipo) VALUES (1, 'LUNA', 0, 2), (2, 'A', " & Format(Today.AddDays(-30), "yyyyMMdd") & ", 1), (3, 'B', " & Format(Today, "yyyyMMdd") & ", 1)")
+        Scalar("INSERT INTO Accoppiamenti (IDFemmina, Esito, DataNascita) VALUES (1, 'GRAVIDA', " & Format(Today.AddDays(-30), "yyyyMMdd") & ")")
+        Dim Counts As String = ""
+        Run(Sub()
+                Dim Stats As frmStatistiche = Open(Of frmStatistiche)()
+                Stats.tbDataI.Text = Format(Today.AddDays(-30), "dd/MM/yyyy")
+                Stats.btnCerca.PerformClick()
+                Counts = String.Join(" ", Stats.lblNCuccioliTot.Text, Stats.lblNCuccioliVenduti.Text, Stats.lblNCucciolRimasti.Text, Stats.lblNRiproduzione.Text, Stats.lblNCucciolate.Text)
+            End Sub)
+        Assert.Equal("2 0 2 0 1", Counts)
+    End Sub
 End Class

@@ -41,12 +41,11 @@ Public Class frmStatistiche
 
         MyStr = ""
 
-        ' Both bounds are strict, so a birth on the start or end date itself is not counted.
         If IsDate(tbDataI.Text) Then
-            MyStr = MyStr & " AND Soggetti.DataNascita > " & Shc.SetData(tbDataI.Text)
+            MyStr = MyStr & " AND Soggetti.DataNascita >= " & Shc.SetData(tbDataI.Text)
         End If
         If IsDate(tbDataF.Text) Then
-            MyStr = MyStr & " AND Soggetti.DataNascita < " & Shc.SetData(tbDataF.Text)
+            MyStr = MyStr & " AND Soggetti.DataNascita <= " & Shc.SetData(tbDataF.Text)
         End If
         ' Zero or less leaves the breed unfiltered.
         If cbRazza.SelectedValue > 0 Then
@@ -90,10 +89,10 @@ Public Class frmStatistiche
         MyStr = ""
 
         If IsDate(tbDataI.Text) Then
-            MyStr = MyStr & " AND Accoppiamenti.DataNascita > " & Shc.SetData(tbDataI.Text)
+            MyStr = MyStr & " AND Accoppiamenti.DataNascita >= " & Shc.SetData(tbDataI.Text)
         End If
         If IsDate(tbDataF.Text) Then
-            MyStr = MyStr & " AND Accoppiamenti.DataNascita < " & Shc.SetData(tbDataF.Text)
+            MyStr = MyStr & " AND Accoppiamenti.DataNascita <= " & Shc.SetData(tbDataF.Text)
         End If
         If cbRazza.SelectedValue > 0 Then
             MyStr = MyStr & " AND Soggetti.IDRazza = " & cbRazza.SelectedValue
