@@ -144,6 +144,18 @@ Public Class MatingsTests
     End Sub
 
     <Fact>
+    Public Sub TheLitterReportShowsTheBirthDateAndSaysWhenThereAreNoPuppies()
+        Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso, DataNascita, IDAccoppiamento) VALUES (1, 'PRIMO', 'M', 20261110, 1)")
+        Run(Sub()
+                Shc.SelectedID = 1
+                Assert.StartsWith("PRIMO - M - Nato: 10/11/2026 - ", Open(Of frmCucciolateDet)().Panel1.Controls(0).Text)
+                Open(Of frmAccoppiamenti)()
+                Shc.SelectedID = 2
+                Assert.Equal("Non ci sono cuccioli inseriti.", Open(Of frmCucciolateDet)().Panel1.Controls.Cast(Of Control).Single().Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AReadOnlyUserFindsAddChangeAndDeleteDisabled()
         Shc.PermissionType = 2
         Run(Sub()

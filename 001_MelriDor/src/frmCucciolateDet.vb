@@ -52,7 +52,7 @@ Partial Public Class frmCucciolateDet
                 newEtichetta.AutoSize = True
                 ' Item indexes follow the SELECT list. Item 5 is the owner's surname and name
                 ' joined in SQL.
-                newEtichetta.Text = WorkingData.Table.Rows(cont).Item(1) & " - " & WorkingData.Table.Rows(cont).Item(2) & " - Nato: " & WorkingData.Table.Rows(cont).Item(3) & " - Microchip: " & WorkingData.Table.Rows(cont).Item(4) & vbCrLf & _
+                newEtichetta.Text = WorkingData.Table.Rows(cont).Item(1) & " - " & WorkingData.Table.Rows(cont).Item(2) & " - Nato: " & GetData(WorkingData.Table.Rows(cont).Item(3)) & " - Microchip: " & WorkingData.Table.Rows(cont).Item(4) & vbCrLf & _
                               "  ---> " & WorkingData.Table.Rows(cont).Item(5) & " - CF: " & WorkingData.Table.Rows(cont).Item(6) & vbCrLf & _
                               "       " & WorkingData.Table.Rows(cont).Item(7) & " - " & WorkingData.Table.Rows(cont).Item(8) & " (" & WorkingData.Table.Rows(cont).Item(9) & ")"
                 Dim nomeFont As String = "Palatino Linotype"
@@ -76,10 +76,10 @@ Partial Public Class frmCucciolateDet
             Dim p As Short = 247
             Dim newEtichetta As New System.Windows.Forms.Label
             newEtichetta.Name = "Label" & contVuoto
+            newEtichetta.AutoSize = True
             newEtichetta.Text = "Non ci sono cuccioli inseriti."
-            ' These coordinates are relative to pbSfondoTab, not to the form or Panel1.
             newEtichetta.Location = New System.Drawing.Point(42, p)
-            pbSfondoTab.Controls.Add(newEtichetta)
+            Panel1.Controls.Add(newEtichetta)
         End If
 
     End Sub
