@@ -50,6 +50,26 @@ Public Class HealthTests
     End Sub
 
     <Fact>
+    Public Sub HomeSkipsDeletedHealthRecordsAndUnbornLittersAlsoAfterADismissal()
+        Scalar("UPDATE Sanitaria SET Abilitato = False WHERE ID = 1; INSERT INTO Sanitaria (IDSoggetti, Data) VALUES (1, " & Giorni(5) & "); " & _
+               "INSERT INTO Accoppiamenti (IDFemmina, IDMaschio) VALUES (1, 2)")
+        Run(Sub()
+                ' The menu leaves HOME and comes back to it, which reads the lists anew.
+                Global.MelriDor.My.MyProject.Forms.frmMDIHome.SanitariaToolStripMenuItem.PerformClick()
+                Global.MelriDor.My.MyProject.Forms.frmMDIHome.HomeToolStripMenuItem.PerformClick()
+                Dim H As frmHome = Shc.actForm
+                Dim Liste = {H.dgvModA, H.dgvModB, H.dgvSverminazioni, H.dgvVaccinazioni}
+                Assert.Equal({2, 1, 2, 1}, Liste.Select(Function(g) g.Rows.Count))
+                Dim Elimina = {H.btnEliminaModA, H.btnEliminaModB, H.btnEliminaSv, H.btnEliminaVac}
+                For i As Integer = 0 To 3
+                    Liste(i).Rows(0).Selected = True
+                    Elimina(i).PerformClick()
+                Next
+                Assert.Equal({1, 0, 1, 0}, Liste.Select(Function(g) g.Rows.Count))
+            End Sub, DialogResult.Yes)
+    End Sub
+
+    <Fact>
     Public Sub PuppyHealthRecordListsItsOwnAndAddsOneForIt()
         Run(Sub()
                 Shc.SelectedID = 4

@@ -18,16 +18,15 @@ Public Class frmHome
     ''' </summary>
     Private Sub frmHome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' MID splits the yyyyMMdd value into dd/mm/yyyy text before DateAdd. A DataNascita that is
-        ' not above 0 yields an empty string instead of a date. This query text is repeated in
-        ' btnEliminaModA_Click, so change both together.
+        ' MID splits the yyyyMMdd value into dd/mm/yyyy text before DateAdd. This query text is
+        ' repeated in btnEliminaModA_Click, so change both together.
         PopolaGrid(Me.dgvModA, "SELECT Accoppiamenti.ID, Ucase(Soggetti.Nome) AS MADRE , UCase(Soggetti_1.Nome) AS PADRE, DateAdd(""d"",25, " & _
                     "IIF(Accoppiamenti.DataNascita > 0, (mid(Accoppiamenti.DataNascita, 7,2)+'/'+mid" & _
                     "(Accoppiamenti.DataNascita, 5,2)+'/'+mid(Accoppiamenti.DataNascita, 1,4)), '')) " & _
                     "AS SCADENZA FROM (Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina " & _
                     "= Soggetti.ID) INNER JOIN Soggetti AS Soggetti_1 ON Accoppiamenti.IDMaschio = So" & _
                     "ggetti_1.ID WHERE Accoppiamenti.Abilitato = True AND Accoppiamenti.ModA = False " & _
-                    "AND Accoppiamenti.DataNascita < " & DataModA & " ORDER BY Accoppiamenti.DataNascita")
+                    "AND Accoppiamenti.DataNascita > 0 AND Accoppiamenti.DataNascita < " & DataModA & " ORDER BY Accoppiamenti.DataNascita")
         ' The hidden column 0 holds the record ID. The double-click and delete handlers read it
         ' through Cells(0), so it must stay first.
         dgvModA.Columns(0).Visible = False
@@ -43,7 +42,7 @@ Public Class frmHome
                     "ADENZA FROM (Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina = Sogg" & _
                     "etti.ID) INNER JOIN Soggetti AS Soggetti_1 ON Accoppiamenti.IDMaschio = Soggetti" & _
                     "_1.ID WHERE Accoppiamenti.Abilitato = True AND Accoppiamenti.ModB = False AND Ac" & _
-                    "coppiamenti.DataNascita < " & DataModB & " ORDER BY Accoppiamenti.DataNascita")
+                    "coppiamenti.DataNascita > 0 AND Accoppiamenti.DataNascita < " & DataModB & " ORDER BY Accoppiamenti.DataNascita")
         dgvModB.Columns(0).Visible = False
         dgvModB.Columns(1).Width = 103
         dgvModB.Columns(2).Width = 104
@@ -56,7 +55,7 @@ Public Class frmHome
                     "IIF(Soggetti.DataNascita > 0, (mid(Soggetti.DataNascita, 7,2)+'/'+mid(Soggetti.D" & _
                     "ataNascita, 5,2)+'/'+mid(Soggetti.DataNascita, 1,4)), '')) AS SCADENZA FROM (Sanitaria RIGHT OUTER JOIN Soggetti ON Sanitaria.IDSoggetti = Soggetti.ID) " & _
                     "INNER JOIN Razze ON Soggetti.IDRazza = Razze.ID WHERE Soggetti.IDTipo = 2 AND So" & _
-                    "ggetti.Abilitato = True AND Sanitaria.SverminazionePromemoria = False AND Soggett" & _
+                    "ggetti.Abilitato = True AND Sanitaria.SverminazionePromemoria = False AND Sanitaria.Abilitato = True AND Soggett" & _
                     "i.DataNascita < " & DataSv & " ORDER BY Sanitaria.Data")
         dgvSverminazioni.Columns(0).Visible = False
         dgvSverminazioni.Columns(1).Width = 103
@@ -70,7 +69,7 @@ Public Class frmHome
                     "taNascita, 5,2)+'/'+mid(Soggetti.DataNascita, 1,4)), '')) AS SCADENZA FROM (Sani" & _
                     "taria RIGHT OUTER JOIN Soggetti ON Sanitaria.IDSoggetti = Soggetti.ID) INNER JOI" & _
                     "N Razze ON Soggetti.IDRazza = Razze.ID WHERE Soggetti.IDTipo = 2 AND Soggetti.Ab" & _
-                    "ilitato = True AND Sanitaria.VaccinazionePromemoria = False AND Soggetti.DataNas" & _
+                    "ilitato = True AND Sanitaria.VaccinazionePromemoria = False AND Sanitaria.Abilitato = True AND Soggetti.DataNas" & _
                     "cita < " & DataVac & " ORDER BY Sanitaria.Data")
         dgvVaccinazioni.Columns(0).Visible = False
         dgvVaccinazioni.Columns(1).Width = 103
@@ -193,7 +192,7 @@ Public Class frmHome
                          "ADENZA FROM (Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina = Sogg" & _
                          "etti.ID) INNER JOIN Soggetti AS Soggetti_1 ON Accoppiamenti.IDMaschio = Soggetti" & _
                          "_1.ID WHERE Accoppiamenti.Abilitato = True AND Accoppiamenti.ModB = False AND Ac" & _
-                         "coppiamenti.DataNascita < " & DataModB & " ORDER BY Accoppiamenti.DataNascita")
+                         "coppiamenti.DataNascita > 0 AND Accoppiamenti.DataNascita < " & DataModB & " ORDER BY Accoppiamenti.DataNascita")
             dgvModB.Columns(0).Visible = False
             dgvModB.Columns(1).Width = 103
             dgvModB.Columns(2).Width = 104
@@ -230,7 +229,7 @@ Public Class frmHome
                         "AS SCADENZA FROM (Accoppiamenti INNER JOIN Soggetti ON Accoppiamenti.IDFemmina " & _
                         "= Soggetti.ID) INNER JOIN Soggetti AS Soggetti_1 ON Accoppiamenti.IDMaschio = So" & _
                         "ggetti_1.ID WHERE Accoppiamenti.Abilitato = True AND Accoppiamenti.ModA = False " & _
-                        "AND Accoppiamenti.DataNascita < " & DataModA & " ORDER BY Accoppiamenti.DataNascita")
+                        "AND Accoppiamenti.DataNascita > 0 AND Accoppiamenti.DataNascita < " & DataModA & " ORDER BY Accoppiamenti.DataNascita")
             dgvModA.Columns(0).Visible = False
             dgvModA.Columns(1).Width = 103
             dgvModA.Columns(2).Width = 104
@@ -266,7 +265,7 @@ Public Class frmHome
                          "IIF(Soggetti.DataNascita > 0, (mid(Soggetti.DataNascita, 7,2)+'/'+mid(Soggetti.D" & _
                          "ataNascita, 5,2)+'/'+mid(Soggetti.DataNascita, 1,4)), '')) AS SCADENZA FROM (Sanitaria RIGHT OUTER JOIN Soggetti ON Sanitaria.IDSoggetti = Soggetti.ID) " & _
                          "INNER JOIN Razze ON Soggetti.IDRazza = Razze.ID WHERE Soggetti.IDTipo = 2 AND So" & _
-                         "ggetti.Abilitato = True AND Sanitaria.SverminazionePromemoria = False AND Soggett" & _
+                         "ggetti.Abilitato = True AND Sanitaria.SverminazionePromemoria = False AND Sanitaria.Abilitato = True AND Soggett" & _
                          "i.DataNascita < " & DataSv & " ORDER BY Sanitaria.Data")
             dgvSverminazioni.Columns(0).Visible = False
             dgvSverminazioni.Columns(1).Width = 103
@@ -304,7 +303,7 @@ Public Class frmHome
                          "taNascita, 5,2)+'/'+mid(Soggetti.DataNascita, 1,4)), '')) AS SCADENZA FROM (Sani" & _
                          "taria RIGHT OUTER JOIN Soggetti ON Sanitaria.IDSoggetti = Soggetti.ID) INNER JOI" & _
                          "N Razze ON Soggetti.IDRazza = Razze.ID WHERE Soggetti.IDTipo = 2 AND Soggetti.Ab" & _
-                         "ilitato = True AND Sanitaria.VaccinazionePromemoria = False AND Soggetti.DataNas" & _
+                         "ilitato = True AND Sanitaria.VaccinazionePromemoria = False AND Sanitaria.Abilitato = True AND Soggetti.DataNas" & _
                          "cita < " & DataVac & " ORDER BY Sanitaria.Data")
             dgvVaccinazioni.Columns(0).Visible = False
             dgvVaccinazioni.Columns(1).Width = 103
