@@ -156,6 +156,21 @@ Public Class MatingsTests
     End Sub
 
     <Fact>
+    Public Sub TheNoteStaysChangeableInModificaWhateverTheOutcome()
+        Scalar("UPDATE Accoppiamenti SET Esito = 'NON GRAVIDA', Nota = 'PRIMA MONTA' WHERE ID = 1")
+        Run(Sub()
+                Shc.SelectedID = 1
+                Dim Det As frmAccoppiamentiDet = Open(Of frmAccoppiamentiDet)()
+                Det.btnModifica.PerformClick()
+                Det.cbEsito.SelectedIndex = 0
+                Assert.False(Det.tbNote.ReadOnly)
+                Enter(Det.tbNote, Det.tbNote.Text & " RIPETERE")
+                Det.btnSalva.PerformClick()
+            End Sub)
+        Assert.Equal("PRIMA MONTA RIPETERE", Scalar("SELECT Nota FROM Accoppiamenti WHERE ID = 1"))
+    End Sub
+
+    <Fact>
     Public Sub AReadOnlyUserFindsAddChangeAndDeleteDisabled()
         Shc.PermissionType = 2
         Run(Sub()

@@ -55,7 +55,7 @@ Public Class frmAccoppiamentiDet
         tbNote.BackColor = Color.White
 
         ' When the outcome is not GRAVIDA, editing starts with the birth and litter fields locked
-        ' and emptied, including the notes and the caesarean flag.
+        ' and emptied, with the caesarean flag.
         If cbEsito.Text = "GRAVIDA" Then
             tbDataNascita.ReadOnly = False
             tbDataNascita.BackColor = Color.White
@@ -83,9 +83,6 @@ Public Class frmAccoppiamentiDet
             tbMorti.Text = ""
             chkCesareo.Enabled = False
             chkCesareo.Checked = False
-            tbNote.ReadOnly = True
-            tbNote.BackColor = Color.FromArgb(225, 210, 185)
-            tbNote.Text = ""
         End If
 
 
@@ -348,9 +345,6 @@ Public Class frmAccoppiamentiDet
             tbMorti.Text = ""
             chkCesareo.Enabled = False
             chkCesareo.Checked = False
-            tbNote.ReadOnly = True
-            tbNote.BackColor = Color.FromArgb(225, 210, 185)
-            tbNote.Text = ""
         End If
     End Sub
 End Class
