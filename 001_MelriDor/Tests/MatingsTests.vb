@@ -144,6 +144,33 @@ Public Class MatingsTests
     End Sub
 
     <Fact>
+    Public Sub TheLitterReportShowsTheBirthDateAndSaysWhenThereAreNoPuppies()
+        Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso, DataNascita, IDAccoppiamento) VALUES (1, 'PRIMO', 'M', 20261110, 1)")
+        Run(Sub()
+                Shc.SelectedID = 1
+                Assert.StartsWith("PRIMO - M - Nato: 10/11/2026 - ", Open(Of frmCucciolateDet)().Panel1.Controls(0).Text)
+                Open(Of frmAccoppiamenti)()
+                Shc.SelectedID = 2
+                Assert.Equal("Non ci sono cuccioli inseriti.", Open(Of frmCucciolateDet)().Panel1.Controls.Cast(Of Control).Single().Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNoteStaysChangeableInModificaWhateverTheOutcome()
+        Scalar("UPDATE Accoppiamenti SET Esito = 'NON GRAVIDA', Nota = 'PRIMA MONTA' WHERE ID = 1")
+        Run(Sub()
+                Shc.SelectedID = 1
+                Dim Det As frmAccoppiamentiDet = Open(Of frmAccoppiamentiDet)()
+                Det.btnModifica.PerformClick()
+                Det.cbEsito.SelectedIndex = 0
+                Assert.False(Det.tbNote.ReadOnly)
+                Enter(Det.tbNote, Det.tbNote.Text & " RIPETERE")
+                Det.btnSalva.PerformClick()
+            End Sub)
+        Assert.Equal("PRIMA MONTA RIPETERE", Scalar("SELECT Nota FROM Accoppiamenti WHERE ID = 1"))
+    End Sub
+
+    <Fact>
     Public Sub AReadOnlyUserFindsAddChangeAndDeleteDisabled()
         Shc.PermissionType = 2
         Run(Sub()
