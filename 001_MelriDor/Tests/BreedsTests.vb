@@ -44,6 +44,7 @@ Public Class BreedsTests
                 AffixesTests.Click(Det.btnModifica)
                 AffixesTests.Type(Det.tbRazza, "BARBONCINO")
                 AffixesTests.Click(Det.btnAnnulla)
+                Assert.Equal("BASSOTTO", Det.tbRazza.Text)
                 AffixesTests.Click(Det.btnElimina)
                 Assert.Equal(0, CType(Shc.actForm, frmRazze).dgvRicerca.Rows.Count)
             End Sub, DialogResult.Yes)

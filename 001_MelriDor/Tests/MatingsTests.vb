@@ -104,6 +104,24 @@ Public Class MatingsTests
     End Sub
 
     <Fact>
+    Public Sub AnnullaAfterASaveShowsAndKeepsTheStoredValues()
+        Run(Sub()
+                Shc.SelectedID = 1
+                Dim Det As frmAccoppiamentiDet = Open(Of frmAccoppiamentiDet)()
+                Det.btnModifica.PerformClick()
+                Enter(Det.tbDataCaloreI, "20/11/2026")
+                Det.btnSalva.PerformClick()
+                Det.btnModifica.PerformClick()
+                Enter(Det.tbDataAccoppiamentoF, "09/12/2026")
+                Det.btnAnnulla.PerformClick()
+                Assert.Equal("20/11/2026", Det.tbDataCaloreI.Text & Det.tbDataAccoppiamentoF.Text)
+                Det.btnModifica.PerformClick()
+                Det.btnSalva.PerformClick()
+            End Sub)
+        Assert.Equal("20261120 0", Scalar("SELECT CONCAT_WS(' ', DataCaloreI, DataAccoppiamentoF) FROM Accoppiamenti WHERE ID = 1"))
+    End Sub
+
+    <Fact>
     Public Sub APuppyIsAddedToTheLitterAndRemoved()
         Scalar("UPDATE Accoppiamenti SET Esito = 'GRAVIDA', DataNascita = 20261205 WHERE ID = 1")
         Dim Litter As frmAccoppiamentiCuccioli = Nothing

@@ -79,6 +79,23 @@ Public Class PuppiesTests
     End Sub
 
     <Fact>
+    Public Sub AnnullaAfterASaveShowsAndKeepsTheStoredValues()
+        Run(Sub()
+                Dim Det As frmCuccioliDet = OpenPuppy()
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbTaglia, "GRANDE")
+                AffixesTests.Click(Det.btnSalva)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbColore, "NERO")
+                AffixesTests.Click(Det.btnAnnulla)
+                Assert.Equal("GRANDE", Det.tbTaglia.Text & Det.tbColore.Text)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Click(Det.btnSalva)
+            End Sub)
+        Assert.Equal("GRANDE", Scalar("SELECT CONCAT_WS(' ', Taglia, Colore) FROM Soggetti WHERE ID = 2"))
+    End Sub
+
+    <Fact>
     Public Sub TheOwnerIsShownAndOpens()
         Run(Sub()
                 Dim Det As frmCuccioliDet = OpenPuppy()

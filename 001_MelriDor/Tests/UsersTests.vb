@@ -103,4 +103,23 @@ Public Class UsersTests
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Utenti WHERE Attivo = TRUE AND ID = 2")))
         Assert.Empty(Names(Shc.actForm))
     End Sub
+
+    <Fact>
+    Public Sub AnnullaAfterASaveAndARefusedDeleteShowsAndKeepsTheStoredValues()
+        AddUser("ROSSI", "MARIO", 2)
+        Run(Sub()
+                Dim Det As frmUtentiDet = OpenRow(OpenUsers(), 0)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbNome, "MARCO")
+                AffixesTests.Click(Det.btnSalva)
+                Det.btnElimina.PerformClick()
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbCognome, "BIANCHI")
+                AffixesTests.Click(Det.btnAnnulla)
+                Assert.Equal("ROSSI MARCO", Det.tbCognome.Text & " " & Det.tbNome.Text)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Click(Det.btnSalva)
+            End Sub, DialogResult.No)
+        Assert.Equal("ROSSI MARCO 1", Scalar("SELECT CONCAT_WS(' ', Cognome, Nome, Attivo) FROM Utenti WHERE ID = 2"))
+    End Sub
 End Class

@@ -192,6 +192,8 @@ Public Class frmAccoppiamentiDet
             SettaDate(TmpData.Table.Rows(0), WorkingData.Table.Rows(BM.Position), "DataCaloreI", "DataCaloreF", "DataAccoppiamentoI", _
              "DataAccoppiamentoF", "DataNascita")
             TmpData.Update()
+            ' What was saved is what ANNULLA brings back from now on.
+            WorkingData.Table.AcceptChanges()
 
             ' The puppies button follows the saved outcome, and only GRAVIDA enables it.
             If cbEsito.Text = "GRAVIDA" Then
@@ -203,6 +205,9 @@ Public Class frmAccoppiamentiDet
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
+        ' The stored values come back, in the row and on screen.
+        WorkingData.Table.RejectChanges()
+        CType(BM, CurrencyManager).Refresh()
         btnModifica.Visible = True
         btnElimina.Visible = True
         btnSalva.Visible = False

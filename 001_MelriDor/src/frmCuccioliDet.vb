@@ -124,12 +124,17 @@ Public Class frmCuccioliDet
         TmpData = DataManagerFactory.GetDataManager(String.Format(strSQL, localID))
         Shc.SettaDate(TmpData.Table.Rows(0), WorkingData.Table.Rows(BM.Position), "DataNascita", "DataMorte", "DataAcquisto", "DataCessione")
         TmpData.Update()
+        ' What was saved is what ANNULLA brings back from now on.
+        WorkingData.Table.AcceptChanges()
     End Sub
 
     ''' <summary>
-    ''' This only locks the fields again. Nothing is sent to the database here.
+    ''' The stored values come back, in the row and on screen, and the fields are locked again.
+    ''' Nothing is sent to the database here.
     ''' </summary>
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
+        WorkingData.Table.RejectChanges()
+        CType(BM, CurrencyManager).Refresh()
         btnModifica.Visible = True : btnElimina.Visible = True : btnSalva.Visible = False : btnAnnulla.Visible = False
         tbNome.ReadOnly = True : tbNome.BackColor = Color.FromArgb(225, 210, 185)
         cbRazza.Enabled = False : cbRazza.BackColor = Color.FromArgb(225, 210, 185)

@@ -53,6 +53,9 @@ Public Class frmRazzeDet
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
+        ' The stored values come back, in the row and on screen.
+        WorkingData.Table.RejectChanges()
+        CType(BM, CurrencyManager).Refresh()
         btnModifica.Visible = True
         btnElimina.Visible = True
         btnSalva.Visible = False

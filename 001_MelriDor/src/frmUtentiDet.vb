@@ -61,6 +61,9 @@ Public Class frmUtentiDet
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
+        ' The stored values come back, in the row and on screen.
+        WorkingData.Table.RejectChanges()
+        CType(BindingContext(WorkingData.Table), CurrencyManager).Refresh()
         btnModifica.Visible = True
         btnElimina.Visible = True
         btnSalva.Visible = False
@@ -89,7 +92,7 @@ Public Class frmUtentiDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         Dim sqlstr As String
         sqlstr = "SELECT Utenti.ID, Utenti.Attivo, Utenti.Eliminato FROM Utenti WHERE Utenti.ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(sqlstr)
+        TmpData = DataManagerFactory.GetDataManager(sqlstr)
 
         Dim queryResult As DialogResult
         queryResult = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
@@ -98,10 +101,10 @@ Public Class frmUtentiDet
             Exit Sub
         End If
 
-        WorkingData.Table.Rows(0).Item("Attivo") = False
-        WorkingData.Table.Rows(0).Item("Eliminato") = True
+        TmpData.Table.Rows(0).Item("Attivo") = False
+        TmpData.Table.Rows(0).Item("Eliminato") = True
 
-        WorkingData.Update()
+        TmpData.Update()
 
         Shc.OpenForm(New frmUtenti, My.Forms.frmMDIHome, True)
     End Sub
@@ -194,6 +197,8 @@ Public Class frmUtentiDet
             TmpData.Table.Rows(0).Item(5) = cbPermesso.SelectedValue
             TmpData.Table.Rows(0).Item(6) = tbNote.Text
             TmpData.Update()
+            ' What was saved is what ANNULLA brings back from now on.
+            WorkingData.Table.AcceptChanges()
 
         End If
 
