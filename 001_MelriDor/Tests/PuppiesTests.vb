@@ -68,6 +68,19 @@ Public Class PuppiesTests
     End Sub
 
     <Fact>
+    Public Sub ARefusedEliminaOrRiproduzioneLeavesThePuppyChangeable()
+        Run(Sub()
+                Dim Det As frmCuccioliDet = OpenPuppy()
+                Det.btnElimina.PerformClick()
+                Raise(Det.lblRiproduzione, "OnClick", EventArgs.Empty)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbTaglia, "PICCOLA")
+                AffixesTests.Click(Det.btnSalva)
+            End Sub, DialogResult.No)
+        Assert.Equal("PICCOLA 1 1", Scalar("SELECT CONCAT_WS(' ', Taglia, IDTipo, Abilitato) FROM Soggetti WHERE ID = 2"))
+    End Sub
+
+    <Fact>
     Public Sub InserisciInRiproduzioneMakesThePuppyABreeder()
         Run(Sub() Raise(OpenPuppy().lblRiproduzione, "OnClick", EventArgs.Empty), DialogResult.Yes)
         Assert.Equal(2, CInt(Scalar("SELECT IDTipo FROM Soggetti WHERE ID = 2")))

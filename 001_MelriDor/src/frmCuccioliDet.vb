@@ -42,15 +42,15 @@ Public Class frmCuccioliDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         ' Deletion is logical: Abilitato is set to False and the row stays in Soggetti.
         Dim SQL As String = "SELECT ID, Abilitato FROM Soggetti WHERE ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(SQL)
+        TmpData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
             Exit Sub
         End If
         ' The row is written only after a Yes. The list form then replaces this one.
-        WorkingData.Table.Rows(0)("Abilitato") = False
-        WorkingData.Update()
+        TmpData.Table.Rows(0)("Abilitato") = False
+        TmpData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub
 
@@ -230,7 +230,7 @@ Public Class frmCuccioliDet
 
     Private Sub lblRiproduzione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRiproduzione.Click
         Dim SQL As String = "SELECT ID, IDTipo FROM Soggetti WHERE ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(SQL)
+        TmpData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler passare questo cucciolo in RIPORODUZIONE?", "Trasferimento in Riproduzione", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
@@ -238,8 +238,8 @@ Public Class frmCuccioliDet
         End If
         ' Only IDTipo changes. The rest of the record is kept as it is, and the list form reopens
         ' afterwards.
-        WorkingData.Table.Rows(0)("IDTipo") = 2
-        WorkingData.Update()
+        TmpData.Table.Rows(0)("IDTipo") = 2
+        TmpData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub
 
