@@ -162,6 +162,17 @@ Public Class MatingsTests
     End Sub
 
     <Fact>
+    Public Sub ReportCucciolataIsEnabledOnlyWhileAMatingIsSelected()
+        Run(Sub()
+                Dim List As frmAccoppiamenti = Open(Of frmAccoppiamenti)()
+                Assert.True(List.btnReport.Enabled)
+                List.tbNome.Text = "zzz"
+                List.btnCerca.PerformClick()
+                Assert.False(List.btnReport.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AReadOnlyUserFindsAddChangeAndDeleteDisabled()
         Shc.PermissionType = 2
         Run(Sub()

@@ -72,7 +72,7 @@ Public Class frmAccoppiamenti
 
     Private Sub dgvRicerca_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRicerca.SelectionChanged
         Try
-            Me.btnReport.Enabled = True
+            Me.btnReport.Enabled = Me.dgvRicerca.SelectedRows.Count > 0
         Catch ex As Exception
             Me.btnReport.Enabled = False
         End Try
