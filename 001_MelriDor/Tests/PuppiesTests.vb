@@ -68,6 +68,19 @@ Public Class PuppiesTests
     End Sub
 
     <Fact>
+    Public Sub ARefusedEliminaOrRiproduzioneLeavesThePuppyChangeable()
+        Run(Sub()
+                Dim Det As frmCuccioliDet = OpenPuppy()
+                Det.btnElimina.PerformClick()
+                Raise(Det.lblRiproduzione, "OnClick", EventArgs.Empty)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbTaglia, "PICCOLA")
+                AffixesTests.Click(Det.btnSalva)
+            End Sub, DialogResult.No)
+        Assert.Equal("PICCOLA 1 1", Scalar("SELECT CONCAT_WS(' ', Taglia, IDTipo, Abilitato) FROM Soggetti WHERE ID = 2"))
+    End Sub
+
+    <Fact>
     Public Sub InserisciInRiproduzioneMakesThePuppyABreeder()
         Run(Sub() Raise(OpenPuppy().lblRiproduzione, "OnClick", EventArgs.Empty), DialogResult.Yes)
         Assert.Equal(2, CInt(Scalar("SELECT IDTipo FROM Soggetti WHERE ID = 2")))
@@ -76,6 +89,23 @@ Public Class PuppiesTests
                 Global.MelriDor.My.MyProject.Forms.frmMDIHome.RiproduttoriToolStripMenuItem.PerformClick()
                 Assert.Equal(2, CType(Shc.actForm, frmRiproduttori).dgvRicerca.Rows.Count)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnnullaAfterASaveShowsAndKeepsTheStoredValues()
+        Run(Sub()
+                Dim Det As frmCuccioliDet = OpenPuppy()
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbTaglia, "GRANDE")
+                AffixesTests.Click(Det.btnSalva)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Type(Det.tbColore, "NERO")
+                AffixesTests.Click(Det.btnAnnulla)
+                Assert.Equal("GRANDE", Det.tbTaglia.Text & Det.tbColore.Text)
+                Det.btnModifica.PerformClick()
+                AffixesTests.Click(Det.btnSalva)
+            End Sub)
+        Assert.Equal("GRANDE", Scalar("SELECT CONCAT_WS(' ', Taglia, Colore) FROM Soggetti WHERE ID = 2"))
     End Sub
 
     <Fact>

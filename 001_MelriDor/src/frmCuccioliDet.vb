@@ -42,15 +42,15 @@ Public Class frmCuccioliDet
     Private Sub btnElimina_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElimina.Click
         ' Deletion is logical: Abilitato is set to False and the row stays in Soggetti.
         Dim SQL As String = "SELECT ID, Abilitato FROM Soggetti WHERE ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(SQL)
+        TmpData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler eliminare questo elemento?", "Eliminazione Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
             Exit Sub
         End If
         ' The row is written only after a Yes. The list form then replaces this one.
-        WorkingData.Table.Rows(0)("Abilitato") = False
-        WorkingData.Update()
+        TmpData.Table.Rows(0)("Abilitato") = False
+        TmpData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub
 
@@ -124,12 +124,17 @@ Public Class frmCuccioliDet
         TmpData = DataManagerFactory.GetDataManager(String.Format(strSQL, localID))
         Shc.SettaDate(TmpData.Table.Rows(0), WorkingData.Table.Rows(BM.Position), "DataNascita", "DataMorte", "DataAcquisto", "DataCessione")
         TmpData.Update()
+        ' What was saved is what ANNULLA brings back from now on.
+        WorkingData.Table.AcceptChanges()
     End Sub
 
     ''' <summary>
-    ''' This only locks the fields again. Nothing is sent to the database here.
+    ''' The stored values come back, in the row and on screen, and the fields are locked again.
+    ''' Nothing is sent to the database here.
     ''' </summary>
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
+        WorkingData.Table.RejectChanges()
+        CType(BM, CurrencyManager).Refresh()
         btnModifica.Visible = True : btnElimina.Visible = True : btnSalva.Visible = False : btnAnnulla.Visible = False
         tbNome.ReadOnly = True : tbNome.BackColor = Color.FromArgb(225, 210, 185)
         cbRazza.Enabled = False : cbRazza.BackColor = Color.FromArgb(225, 210, 185)
@@ -225,7 +230,7 @@ Public Class frmCuccioliDet
 
     Private Sub lblRiproduzione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblRiproduzione.Click
         Dim SQL As String = "SELECT ID, IDTipo FROM Soggetti WHERE ID = " & localID
-        WorkingData = DataManagerFactory.GetDataManager(SQL)
+        TmpData = DataManagerFactory.GetDataManager(SQL)
         Dim Yes_No As DialogResult
         Yes_No = MessageBox.Show("Sei sicuro di voler passare questo cucciolo in RIPORODUZIONE?", "Trasferimento in Riproduzione", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
         If Yes_No = DialogResult.No Then
@@ -233,8 +238,8 @@ Public Class frmCuccioliDet
         End If
         ' Only IDTipo changes. The rest of the record is kept as it is, and the list form reopens
         ' afterwards.
-        WorkingData.Table.Rows(0)("IDTipo") = 2
-        WorkingData.Update()
+        TmpData.Table.Rows(0)("IDTipo") = 2
+        TmpData.Update()
         Shc.OpenForm(New frmCuccioli, frmMDIHome, True)
     End Sub
 
