@@ -89,8 +89,8 @@ Public Class Shc
 
     query1 = myQuery.ToLower
     ' The table name is the word after the first standalone "from", found by splitting the
-    ' lowercased query on single spaces; the query itself is sent unchanged.
-    strArr = query1.Split(New Char() {" "c})
+    ' lowercased query on spaces and line breaks; the query itself is sent unchanged.
+    strArr = query1.Split(New Char() {" "c, vbTab, vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
     ind = Array.IndexOf(strArr, "from")
 
     If AddEmptyRow = True Then
@@ -184,9 +184,8 @@ Public Class Shc
   Public Shared Function ValidaEmail(ByVal myEmail) As Boolean
     Dim EmailRegex As New System.Text.RegularExpressions.Regex("\S+@\S+\.\S+")
 
-    ' Returns True only when the text does not match; a match reaches End Function and returns
-    ' False.
-    If Not EmailRegex.IsMatch(myEmail) Then
+    ' Returns True only when the text matches; otherwise it reaches End Function and returns False.
+    If EmailRegex.IsMatch(myEmail) Then
       Return True
     End If
   End Function
