@@ -80,6 +80,7 @@ Public Class UsersTests
                 Det = OpenRow(List, 0)
             End Sub)
         Assert.Equal(Format(Today, "yyyyMMdd"), CStr(Scalar("SELECT DataInserimento FROM Utenti WHERE UserID = 'MROSSI'")))
+        Assert.NotEqual("SEGRETO", Scalar("SELECT Pwd FROM Utenti WHERE ID = 2"))
         Assert.Equal(2, Shc.PermissionType)
         Assert.Equal({"ROSSI MARIO"}, Names(List))
         Assert.False(List.btnAggiungi.Enabled)
@@ -95,8 +96,10 @@ Public Class UsersTests
                 Det.btnModifica.PerformClick()
                 Det.tbNome.Text = "MARCO"
                 Det.cbPermesso.SelectedValue = 1
+                Det.tbPWD.Text = "NUOVA1"
                 Det.btnSalva.PerformClick()
                 Assert.Equal("MARCO", CStr(Scalar("SELECT Nome FROM Utenti WHERE ID = 2")))
+                Assert.True(Shc.VerificaPassword("nuova1", Scalar("SELECT Pwd FROM Utenti WHERE ID = 2")))
                 Assert.Equal(1, CInt(Scalar("SELECT IDPermesso FROM Utenti WHERE ID = 2")))
                 Det.btnElimina.PerformClick()
             End Sub, DialogResult.Yes)

@@ -4,7 +4,7 @@ CREATE TABLE Act (Id INT AUTO_INCREMENT PRIMARY KEY, ActivationKey VARCHAR(255),
 CREATE TABLE nAccessi (ID INT AUTO_INCREMENT PRIMARY KEY, nAccessi INT NOT NULL DEFAULT 0);
 CREATE TABLE Permessi (ID INT AUTO_INCREMENT PRIMARY KEY, Descrizione VARCHAR(50));
 CREATE TABLE Utenti (ID INT AUTO_INCREMENT PRIMARY KEY, Nome VARCHAR(50), Cognome VARCHAR(50), UserID VARCHAR(20),
-  Pwd VARCHAR(20), IDPermesso INT, Annotazioni VARCHAR(255), DataInserimento INT DEFAULT 0,
+  Pwd VARCHAR(100), IDPermesso INT, Annotazioni VARCHAR(255), DataInserimento INT DEFAULT 0,
   Attivo BOOLEAN DEFAULT TRUE, Eliminato BOOLEAN DEFAULT FALSE);
 CREATE TABLE Affissi (ID INT AUTO_INCREMENT PRIMARY KEY, Descrizione VARCHAR(100), CodFisc VARCHAR(16), PIva VARCHAR(11),
   Abilitato BOOLEAN DEFAULT TRUE);
@@ -40,8 +40,9 @@ CREATE FUNCTION DateAdd(Intervallo VARCHAR(4), Numero INT, Data VARCHAR(10)) RET
 
 INSERT INTO nAccessi (ID, nAccessi) VALUES (1, 0);
 INSERT INTO Permessi (ID, Descrizione) VALUES (1, 'Amministratore'), (2, 'Consultazione');
+-- The administrator's password admin1, as Shc.HashPassword keeps it.
 INSERT INTO Utenti (ID, Nome, Cognome, UserID, Pwd, IDPermesso, Attivo, Eliminato)
-  VALUES (1, 'Amministratore', '', 'admin', 'admin1', 1, TRUE, FALSE);
+  VALUES (1, 'Amministratore', '', 'admin', 'G8z+4IVKfBBe0ChohIg4xg==:ZglYId+wN1lCB07AYxCDq1kyFhn90mw/zcj465fmwG0=', 1, TRUE, FALSE);
 INSERT INTO Tipi (ID, Descrizione) VALUES (1, 'Cucciolo'), (2, 'Riproduttore');
 INSERT INTO Stati (ID, Descrizione) VALUES (1, 'Disponibile'), (2, 'Prenotato'), (3, 'Venduto');
 INSERT INTO PedigreeTipo (ID, Descrizione) VALUES (1, 'ROI'), (2, 'RSR'), (3, 'Senza pedigree');

@@ -190,6 +190,23 @@ Public Class Shc
     End If
   End Function
 
+  ' Passwords are kept as "salt:hash" in Base64, PBKDF2 (SHA-256) of the password in capitals, since
+  ' the forms type it in capitals and the login has always matched it whatever its case.
+  Public Shared Function HashPassword(ByVal myPwd As String, Optional ByVal Salt() As Byte = Nothing) As String
+    If Salt Is Nothing Then
+      ReDim Salt(15)
+      Dim Rng As New System.Security.Cryptography.RNGCryptoServiceProvider
+      Rng.GetBytes(Salt)
+    End If
+    Dim Kdf As New System.Security.Cryptography.Rfc2898DeriveBytes(myPwd.ToUpperInvariant, Salt, 10000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+    Return Convert.ToBase64String(Salt) & ":" & Convert.ToBase64String(Kdf.GetBytes(32))
+  End Function
+
+  Public Shared Function VerificaPassword(ByVal myPwd As String, ByVal myHash As String) As Boolean
+    Dim Parts() As String = myHash.Split(":"c)
+    Return Parts.Length = 2 AndAlso HashPassword(myPwd, Convert.FromBase64String(Parts(0))) = myHash
+  End Function
+
   Public Shared Function fn_GenGuid() As String
     Dim strChars As Object
     Dim strGuid As Object

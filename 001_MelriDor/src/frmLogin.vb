@@ -9,8 +9,12 @@ Public Class frmLogin
     Private Sub OK_Click(ByVal sender As System.Object, _
       ByVal e As System.EventArgs) Handles OK.Click
         Dim UserLog As IDataManager = DataManagerFactory.GetDataManager _
-            (String.Format("Select Nome, Cognome, IdPermesso From Utenti Where UserId = '{0}' And Pwd = '{1}' And Attivo = TRUE", _
-                           Replace(UsernameTextBox.Text, "'", "''"), Replace(PasswordTextBox.Text, "'", "''")))
+            (String.Format("Select Nome, Cognome, IdPermesso, Pwd From Utenti Where UserId = '{0}' And Attivo = TRUE", _
+                           Replace(UsernameTextBox.Text, "'", "''")))
+        ' The password is matched against each user's stored hash; the users it does not match are dropped.
+        For Each Row As DataRow In UserLog.Table.Select()
+            If Not Shc.VerificaPassword(PasswordTextBox.Text, Row.Item(3).ToString) Then UserLog.Table.Rows.Remove(Row)
+        Next
 
         If Not UserLog.IsEmpty Then
             Shc.PermissionType = CType(UserLog.Table.Rows(0).Item(2), Int16)

@@ -43,7 +43,7 @@ Public Class frmUtentiAdd
                 Me.tbNome.Text, _
                 Me.tbCognome.Text, _
                 Me.tbUserID.Text, _
-                Me.tbPWD.Text, _
+                Shc.HashPassword(Me.tbPWD.Text), _
                 Me.cbPermesso.SelectedValue, _
                 Me.tbNote.Text, _
                 Shc.SetData(DataOggi), _

@@ -137,6 +137,8 @@ Public Class frmUtentiDet
     Private TmpData As DataManager.IDataManager
     Private Sub btnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalva.Click
         Dim sMess As String = ""
+        ' A password left as shown is the stored hash and is kept; only a new one is checked and hashed.
+        Dim NuovaPwd As Boolean = tbPWD.Text <> WorkingData.Table.Rows(0).Item(4, DataRowVersion.Original).ToString
 
         If tbUserID.Text = "" Then
             sMess = "Il campo <USERID> deve essere compilato"
@@ -146,11 +148,11 @@ Public Class frmUtentiDet
             sMess = sMess & vbCrLf & "Il campo <PASSWORD> deve essere compilato"
         End If
 
-        If tbPWD.Text.Length < 6 Then
+        If NuovaPwd And tbPWD.Text.Length < 6 Then
             sMess = sMess & vbCrLf & "Il campo <PASSWORD> deve essere almeno di 6 caratteri"
         End If
 
-        If tbPWD.Text.Length > 20 Then
+        If NuovaPwd And tbPWD.Text.Length > 20 Then
             sMess = sMess & vbCrLf & "Il campo <PASSWORD> deve essere al massimo di 20 caratteri"
         End If
 
@@ -193,11 +195,12 @@ Public Class frmUtentiDet
             TmpData.Table.Rows(0).Item(1) = tbNome.Text
             TmpData.Table.Rows(0).Item(2) = tbCognome.Text
             TmpData.Table.Rows(0).Item(3) = tbUserID.Text
-            TmpData.Table.Rows(0).Item(4) = tbPWD.Text
+            If NuovaPwd Then TmpData.Table.Rows(0).Item(4) = Shc.HashPassword(tbPWD.Text)
             TmpData.Table.Rows(0).Item(5) = cbPermesso.SelectedValue
             TmpData.Table.Rows(0).Item(6) = tbNote.Text
             TmpData.Update()
             ' What was saved is what ANNULLA brings back from now on.
+            WorkingData.Table.Rows(0).Item(4) = TmpData.Table.Rows(0).Item(4)
             WorkingData.Table.AcceptChanges()
 
         End If
