@@ -65,7 +65,7 @@ Public Class UsersTests
                 Dim Add As frmUtentiAdd = Shc.actForm
                 Add.tbCognome.Text = "ROSSI"
                 Add.tbNome.Text = "MARIO"
-                Add.tbUserID.Text = "MROSSI"
+                Add.tbUserID.Text = "UFFICIO\MROSSI"
                 Add.tbPWD.Text = "SEGRETO"
                 Add.cbPermesso.SelectedValue = 2
                 Add.btnSalva.PerformClick()
@@ -73,13 +73,13 @@ Public Class UsersTests
                 Global.MelriDor.My.MyProject.Forms.frmMDIHome.HomeToolStripMenuItem.PerformClick()
                 Dim Login As New frmLogin
                 Login.Show()
-                Login.UsernameTextBox.Text = "mrossi"
+                Login.UsernameTextBox.Text = "ufficio\mrossi"
                 Login.PasswordTextBox.Text = "segreto"
                 Login.OK.PerformClick()
                 List = OpenUsers()
                 Det = OpenRow(List, 0)
             End Sub)
-        Assert.Equal(Format(Today, "yyyyMMdd"), CStr(Scalar("SELECT DataInserimento FROM Utenti WHERE UserID = 'MROSSI'")))
+        Assert.Equal(Format(Today, "yyyyMMdd"), CStr(Scalar("SELECT DataInserimento FROM Utenti WHERE UserID = 'UFFICIO\MROSSI'")))
         Assert.NotEqual("SEGRETO", Scalar("SELECT Pwd FROM Utenti WHERE ID = 2"))
         Assert.Equal(2, Shc.PermissionType)
         Assert.Equal({"ROSSI MARIO"}, Names(List))

@@ -348,7 +348,8 @@ Public Class MySqlDataManager
     'Access SQL
     Private Const Lit As String = "'(?:[^']|'')*'"
     Private Const Operand As String = "(?:\w+(?:\.\w+)*\s*)?\((?>[^()']+|" & Lit & "|\((?<d>)|\)(?<-d>))*(?(d)(?!))\)|" & Lit & "|\w+(?:\.\w+)*"
-    ' A literal is matched whole, so nothing inside it is rewritten.
+    ' A literal is matched whole, so nothing inside it is rewritten but its backslashes: plain
+    ' characters in Access, they are doubled for MariaDB, which reads one as an escape.
     Private Shared ReadOnly AccessForms As New Regex("(?<![\w.])(?<op>" & Operand & ")(?:\s*\+\s*(?<op>" & Operand & "))+|" & _
         Lit & "|\[(?<name>\w+)\]|\bIIF(?=\s*\()", RegexOptions.IgnoreCase)
 
@@ -363,7 +364,7 @@ Public Class MySqlDataManager
     Private Shared Function ToMySqlForm(ByVal m As Match) As String
         If m.Groups("name").Success Then Return "`" & m.Groups("name").Value & "`"
         If Not m.Groups("op").Success Then
-            If m.Value.StartsWith("'") Then Return m.Value
+            If m.Value.StartsWith("'") Then Return m.Value.Replace("\", "\\")
             Return "IF"
         End If
         Dim Ops As New List(Of String)
