@@ -24,7 +24,10 @@ Public Class HealthTests
 
     <Fact>
     Public Sub HomeListsTheDueRemindersOpensOneAndTheAdministratorDismissesThem()
+        Scalar("UPDATE Sanitaria SET ID = ID + 40000; UPDATE Accoppiamenti SET ID = ID + 40000")
         Run(Sub()
+                Shc.actForm.Close()
+                Shc.OpenForm(New frmHome, Global.MelriDor.My.MyProject.Forms.frmMDIHome, True)
                 Dim H As frmHome = Shc.actForm
                 Assert.Equal({2, 1, 2, 1, 1}, {H.dgvModA.Rows.Count, H.dgvModB.Rows.Count, H.dgvSverminazioni.Rows.Count, H.dgvVaccinazioni.Rows.Count, H.dgvVarie.Rows.Count})
                 Assert.Equal("LUNA", H.dgvVaccinazioni.Rows(0).Cells(2).Value)
@@ -44,9 +47,9 @@ Public Class HealthTests
                     Assert.False(Lista.Item2.Enabled)
                 Next
             End Sub, DialogResult.Yes)
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Accoppiamenti WHERE (ModA = False AND ID < 3) OR (ModB = False AND ID = 2)")))
-        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Sanitaria WHERE ID < 3 AND SverminazionePromemoria = False")))
-        Assert.Equal("1 0 0", Scalar("SELECT CONCAT(VaccinazionePromemoria, ' ', Promemoria, ' ', Ripetizione) FROM Sanitaria WHERE ID = 1"))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Accoppiamenti WHERE (ModA = False AND ID < 40003) OR (ModB = False AND ID = 40002)")))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Sanitaria WHERE ID < 40003 AND SverminazionePromemoria = False")))
+        Assert.Equal("1 0 0", Scalar("SELECT CONCAT(VaccinazionePromemoria, ' ', Promemoria, ' ', Ripetizione) FROM Sanitaria WHERE ID = 40001"))
     End Sub
 
     <Fact>

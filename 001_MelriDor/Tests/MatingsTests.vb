@@ -146,7 +146,8 @@ Public Class MatingsTests
     <Fact>
     Public Sub TheLitterReportShowsTheParentsAndThePuppiesWithTheirOwners()
         Scalar("INSERT INTO Proprietari (ID, Cognome, Nome, CodFisc, Indirizzo, Citta, Provincia) VALUES (1, 'Rossi', 'Mario', 'RSSMRA', 'Via Roma 1', 'Roma', 16)")
-        Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso, IDProprietario, IDAccoppiamento) VALUES (1, 'PRIMO', 'M', 1, 1), (1, 'SECONDA', 'F', 0, 1)")
+        Scalar("UPDATE Accoppiamenti SET ID = 40000 WHERE ID = 1")
+        Scalar("INSERT INTO Soggetti (IDRazza, Nome, Sesso, IDProprietario, IDAccoppiamento) VALUES (1, 'PRIMO', 'M', 1, 40000), (1, 'SECONDA', 'F', 0, 40000)")
         Run(Sub()
                 Dim List As frmAccoppiamenti = Open(Of frmAccoppiamenti)()
                 List.btnReport.PerformClick()

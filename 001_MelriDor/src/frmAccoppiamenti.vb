@@ -79,9 +79,8 @@ Public Class frmAccoppiamenti
     End Sub
 
     Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
-        Dim mySelection As Short = 0
-        ' The ID is converted to Short, so it must lie within -32768 to 32767, or CShort throws.
-        mySelection = CShort(Me.dgvRicerca.SelectedRows.Item(0).Cells(0).Value)
+        Dim mySelection As Integer = 0
+        mySelection = CInt(Me.dgvRicerca.SelectedRows.Item(0).Cells(0).Value)
         Shc.SelectedID = mySelection
         Call Shc.OpenForm(New frmCucciolateDet, My.Forms.frmMDIHome, True)
     End Sub

@@ -11,7 +11,7 @@ Public Class frmCuccioliDet
     Private BM As BindingManagerBase
     Private localID As Integer = 0
     Private TmpData As IDataManager
-    Private IDProprietario As Int16 = 0
+    Private IDProprietario As Integer = 0
 #End Region
 
     Private Sub btnModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModifica.Click
@@ -193,7 +193,7 @@ Public Class frmCuccioliDet
 
         Dim strProp As String = ""
         ' Index 15 is IDProprietario in the SELECT above. Rows(0) assumes the ID matched a row.
-        ' The value must fit an Int16, and 0 means no owner.
+        ' 0 means no owner.
         IDProprietario = WorkingData.Table.Rows(0)(15)
 
         ' When no owner row exists, Rows(0) throws, the empty Catch swallows it, and the owner box

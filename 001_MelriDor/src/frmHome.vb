@@ -98,12 +98,11 @@ Public Class frmHome
     End Sub
 
     ''' <summary>
-    ''' The grid uses FullRowSelect, so the double-clicked row is SelectedRows(0). The record ID
-    ''' must fit in a Short (at most 32767), or the conversion throws.
+    ''' The grid uses FullRowSelect, so the double-clicked row is SelectedRows(0).
     ''' </summary>
     Private Sub dgvSverminazioni_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSverminazioni.CellDoubleClick
 
-        Dim SelSanitario As Short = 0
+        Dim SelSanitario As Integer = 0
 
         SelSanitario = dgvSverminazioni.SelectedRows(0).Cells(0).Value
         ' SelectedID is assigned before the detail form is constructed. Anything that form reads
@@ -115,7 +114,7 @@ Public Class frmHome
 
     Private Sub dgvVaccinazioni_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvVaccinazioni.CellDoubleClick
 
-        Dim SelSanitario As Short = 0
+        Dim SelSanitario As Integer = 0
 
         SelSanitario = dgvVaccinazioni.SelectedRows(0).Cells(0).Value
         SelectedID = SelSanitario
@@ -129,7 +128,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub dgvModA_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvModA.CellDoubleClick
 
-        Dim SelAccoppiamento As Short = 0
+        Dim SelAccoppiamento As Integer = 0
 
         SelAccoppiamento = dgvModA.SelectedRows(0).Cells(0).Value
         SelectedID = SelAccoppiamento
@@ -139,7 +138,7 @@ Public Class frmHome
 
     Private Sub dgvModB_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvModB.CellDoubleClick
 
-        Dim SelAccoppiamento As Short = 0
+        Dim SelAccoppiamento As Integer = 0
 
         SelAccoppiamento = dgvModB.SelectedRows(0).Cells(0).Value
         SelectedID = SelAccoppiamento
@@ -149,7 +148,7 @@ Public Class frmHome
 
     Private Sub dgvVarie_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvVarie.CellDoubleClick
 
-        Dim SelSanitario As Short = 0
+        Dim SelSanitario As Integer = 0
 
         SelSanitario = dgvVarie.SelectedRows(0).Cells(0).Value
         SelectedID = SelSanitario
@@ -167,7 +166,7 @@ Public Class frmHome
 
             Dim Sql As String = "SELECT ID, ModB FROM Accoppiamenti WHERE ID = {0}"
 
-            Dim AccoppiamentoID As Short = dgvModB.SelectedRows(0).Cells(0).Value
+            Dim AccoppiamentoID As Integer = dgvModB.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, AccoppiamentoID)
 
             ' The record is loaded before the user is asked. Answering No exits without writing
@@ -211,7 +210,7 @@ Public Class frmHome
 
             Dim Sql As String = "SELECT ID, ModA FROM Accoppiamenti WHERE ID = {0}"
 
-            Dim AccoppiamentoID As Short = dgvModA.SelectedRows(0).Cells(0).Value
+            Dim AccoppiamentoID As Integer = dgvModA.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, AccoppiamentoID)
 
             WorkingData = DataManagerFactory.GetDataManager(Sql)
@@ -249,7 +248,7 @@ Public Class frmHome
 
             Dim Sql As String = "SELECT ID, SverminazionePromemoria FROM Sanitaria WHERE ID = {0}"
 
-            Dim SanitariaID As Short = dgvSverminazioni.SelectedRows(0).Cells(0).Value
+            Dim SanitariaID As Integer = dgvSverminazioni.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
             WorkingData = DataManagerFactory.GetDataManager(Sql)
@@ -286,7 +285,7 @@ Public Class frmHome
 
             Dim Sql As String = "SELECT ID, VaccinazionePromemoria FROM Sanitaria WHERE ID = {0}"
 
-            Dim SanitariaID As Short = dgvVaccinazioni.SelectedRows(0).Cells(0).Value
+            Dim SanitariaID As Integer = dgvVaccinazioni.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
             WorkingData = DataManagerFactory.GetDataManager(Sql)
@@ -325,7 +324,7 @@ Public Class frmHome
 
             Dim Sql As String = "SELECT ID, Promemoria, Ripetizione FROM Sanitaria WHERE ID = {0}"
 
-            Dim SanitariaID As Short = dgvVarie.SelectedRows(0).Cells(0).Value
+            Dim SanitariaID As Integer = dgvVarie.SelectedRows(0).Cells(0).Value
             Sql = String.Format(Sql, SanitariaID)
 
             WorkingData = DataManagerFactory.GetDataManager(Sql)
