@@ -72,6 +72,10 @@ Public Class MatingsTests
                 Assert.False(Det.btnCuccioli.Enabled)
                 Det.btnModifica.PerformClick()
                 Assert.True(Det.tbDataNascita.ReadOnly)
+                ' A save refused for a wrong date leaves the card in MODIFICA.
+                Enter(Det.tbDataCaloreI, "XX")
+                Det.btnSalva.PerformClick()
+                Enter(Det.tbDataCaloreI, "")
                 Det.cbEsito.SelectedIndex = 1
                 Det.cbEsito.DataBindings(0).WriteValue()
                 Assert.False(Det.tbDataNascita.ReadOnly)

@@ -108,7 +108,6 @@ Public Class frmAccoppiamentiDet
     End Sub
 
     Private Sub btnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalva.Click
-        isModify = False
         Dim err As String = ""
 
         ' Empty fields pass. Only non-empty text that IsDate or IsNumeric rejects is reported.
@@ -146,6 +145,7 @@ Public Class frmAccoppiamentiDet
         If err <> "" Then
             MessageBox.Show(err, "ERRORE", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         Else
+            isModify = False
             btnModifica.Visible = True
             btnElimina.Visible = True
             btnSalva.Visible = False
