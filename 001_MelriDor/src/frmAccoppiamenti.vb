@@ -66,6 +66,7 @@ Public Class frmAccoppiamenti
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Shc.SelectedID = CInt(Me.dgvRicerca.SelectedRows(0).Cells(0).Value)
         Call Shc.OpenForm(New frmAccoppiamentiDet, My.Forms.frmMDIHome, True)
     End Sub

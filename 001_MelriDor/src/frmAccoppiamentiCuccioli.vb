@@ -98,6 +98,7 @@ Public Class frmAccoppiamentiCuccioli
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Shc.SelectedID = dgvRicerca.SelectedRows(0).Cells(0).Value
         Shc.OpenForm(New frmCuccioliDet, frmMDIHome, True)
     End Sub

@@ -22,11 +22,13 @@ Public Class frmAffissi
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Shc.SelectedID = dgvRicerca.SelectedRows.Item(0).Cells(0).Value
 
         Shc.OpenForm(New frmAffissiDet(), frmMDIHome, True)
     End Sub
     Private Sub dgvRazze_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRazze.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Shc.SelectedID = dgvRazze.SelectedRows.Item(0).Cells(0).Value
 
         Shc.OpenForm(New frmRazzeDet, frmMDIHome, True)

@@ -101,6 +101,7 @@ Public Class frmHome
     ''' The grid uses FullRowSelect, so the double-clicked row is SelectedRows(0).
     ''' </summary>
     Private Sub dgvSverminazioni_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSverminazioni.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SelSanitario As Integer = 0
 
@@ -113,6 +114,7 @@ Public Class frmHome
     End Sub
 
     Private Sub dgvVaccinazioni_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvVaccinazioni.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SelSanitario As Integer = 0
 
@@ -127,6 +129,7 @@ Public Class frmHome
     ''' frmSanitariaDet.
     ''' </summary>
     Private Sub dgvModA_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvModA.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SelAccoppiamento As Integer = 0
 
@@ -137,6 +140,7 @@ Public Class frmHome
     End Sub
 
     Private Sub dgvModB_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvModB.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SelAccoppiamento As Integer = 0
 
@@ -147,6 +151,7 @@ Public Class frmHome
     End Sub
 
     Private Sub dgvVarie_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvVarie.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
 
         Dim SelSanitario As Integer = 0
 

@@ -52,6 +52,7 @@ Public Class frmProprietari
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         ' The ID is read from hidden column 0 of the selected row.
         Shc.SelectedID = CInt(dgvRicerca.SelectedRows(0).Cells(0).Value)
         Shc.OpenForm(New frmProprietariDet, frmMDIHome, True)

@@ -42,7 +42,7 @@ Public Class frmProprietariCuccioli
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
-        If dgvRicerca.SelectedRows.Count = 0 Then Exit Sub
+        If e.RowIndex < 0 Or dgvRicerca.SelectedRows.Count = 0 Then Exit Sub
         Shc.SelectedID = CInt(dgvRicerca.SelectedRows(0).Cells(0).Value)
         Shc.OpenForm(New frmCuccioliDet, frmMDIHome, True)
     End Sub

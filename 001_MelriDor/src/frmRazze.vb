@@ -39,6 +39,7 @@ Public Class frmRazze
     ''' Apre il contenuto della maschera di dettaglios
     ''' </summary>
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Cells(0) is the hidden ID column.
         SelectedID = CInt(dgvRicerca.SelectedRows(0).Cells(0).Value)
         OpenForm(New frmRazzeDet, frmMDIHome, True)

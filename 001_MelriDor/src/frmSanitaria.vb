@@ -28,6 +28,7 @@ Public Class frmSanitaria
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         SelectedID = CInt(dgvRicerca.SelectedRows(0).Cells(0).Value)
         OpenForm(New frmSanitariaDet, frmMDIHome, True)
     End Sub

@@ -46,6 +46,7 @@ Public Class frmUtenti
     End Sub
 
     Private Sub dgvRicerca_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRicerca.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         ' Column 0 holds the hidden Utenti.ID. Reading SelectedRows works because the grid selects
         ' full rows, one at a time.
         SelectedID = dgvRicerca.SelectedRows(0).Cells(0).Value
