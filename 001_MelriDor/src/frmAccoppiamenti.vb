@@ -7,7 +7,7 @@ Public Class frmAccoppiamenti
 
     Private Sub frmAccoppiamenti_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only permission type 1 may add matings.
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             Me.btnAggiungi.Enabled = False
         End If
         Shc.PopolaCombo(Me.cbRazza, "SELECT ID, UCASE(Descrizione) as Descrizione FROM Razze WHERE Abilitato = true ORDER BY Descrizione", True)

@@ -20,7 +20,7 @@ Public Class frmAccoppiamentiAdd
 
         ' Only permission type 1 can save. Other users can fill in the form, but the save button
         ' stays disabled.
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnSalva.Enabled = False
         End If
 

@@ -3,7 +3,7 @@ Public Class frmAccoppiamentiCuccioliAdd
 
     Private Sub frmAccoppiamentiCuccioliAdd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Only PermissionType 1 may save.
-        If PermissionType <> 1 Then
+        If PermissionType <> PermissionTypes.Amministratore Then
             btnSalva.Enabled = False
         End If
 

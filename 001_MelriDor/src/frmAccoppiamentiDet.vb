@@ -238,7 +238,7 @@ Public Class frmAccoppiamentiDet
 
     Private Sub frmAccoppiamentiDet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only permission type 1 may edit or delete. Other users see the record read-only.
-        If PermissionType <> 1 Then
+        If PermissionType <> PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
         End If

@@ -2,7 +2,7 @@ Public Class frmAffissi
 
     Private Sub frmAffissi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Only PermissionType 1 may add new prefixes.
-        If Shc.PermissionType <> 1 Then Me.btnAggiungi.Enabled = False
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then Me.btnAggiungi.Enabled = False
         Shc.PopolaGrid(Me.dgvRicerca, "SELECT ID, UCase(Descrizione) as AFFISSO, UCase(CodFisc) AS CODFISC, UCase(PIva) AS PIVA FROM Affissi WHERE Abilitato = True")
         ' Column 0 is the prefix ID; it is hidden but kept, because selection and double-click
         ' read it from Cells(0).

@@ -24,7 +24,7 @@ Public Class frmAffissiAdd
     End Sub
 
     Private Sub frmAffissiAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Shc.PermissionType <> 1 Then btnSalva.Enabled = False
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then btnSalva.Enabled = False
 
         Me.WorkingData = DataManagerFactory.GetDataManager("SELECT ID, Descrizione, CodFisc, PIva, Abilitato FROM Affissi WHERE ID = 0")
     End Sub

@@ -51,7 +51,7 @@ Public Class frmAffissiDet
     End Sub
 
     Private Sub frmAffissiDet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
         End If

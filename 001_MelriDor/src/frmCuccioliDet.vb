@@ -159,7 +159,7 @@ Public Class frmCuccioliDet
 
         ' Any PermissionType other than 1 blocks editing, deletion, owner linking and the breeding
         ' transfer. Attachments and the health record stay available.
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
             lblAssociaProprietario.Enabled = False

@@ -167,7 +167,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub btnEliminaModB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminaModB.Click
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
 
             Dim Sql As String = "SELECT ID, ModB FROM Accoppiamenti WHERE ID = {0}"
 
@@ -211,7 +211,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub btnEliminaModA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminaModA.Click
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
 
             Dim Sql As String = "SELECT ID, ModA FROM Accoppiamenti WHERE ID = {0}"
 
@@ -249,7 +249,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub btnEliminaSv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminaSv.Click
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
 
             Dim Sql As String = "SELECT ID, SverminazionePromemoria FROM Sanitaria WHERE ID = {0}"
 
@@ -286,7 +286,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub btnEliminaVac_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminaVac.Click
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
 
             Dim Sql As String = "SELECT ID, VaccinazionePromemoria FROM Sanitaria WHERE ID = {0}"
 
@@ -325,7 +325,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub btnEliminaVarie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminaVarie.Click
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
 
             Dim Sql As String = "SELECT ID, Promemoria, Ripetizione FROM Sanitaria WHERE ID = {0}"
 
@@ -369,7 +369,7 @@ Public Class frmHome
     ''' </summary>
     Private Sub dgvModA_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvModA.SelectionChanged
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
             Try
                 btnEliminaModA.Enabled = dgvModA.SelectedRows.Count > 0
             Catch ex As Exception
@@ -381,7 +381,7 @@ Public Class frmHome
 
     Private Sub dgvModB_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvModB.SelectionChanged
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
             Try
                 btnEliminaModB.Enabled = dgvModB.SelectedRows.Count > 0
             Catch ex As Exception
@@ -393,7 +393,7 @@ Public Class frmHome
 
     Private Sub dgvSverminazioni_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvSverminazioni.SelectionChanged
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
             Try
                 btnEliminaSv.Enabled = dgvSverminazioni.SelectedRows.Count > 0
             Catch ex As Exception
@@ -405,7 +405,7 @@ Public Class frmHome
 
     Private Sub dgvVaccinazioni_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvVaccinazioni.SelectionChanged
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
             Try
                 btnEliminaVac.Enabled = dgvVaccinazioni.SelectedRows.Count > 0
             Catch ex As Exception
@@ -417,7 +417,7 @@ Public Class frmHome
 
     Private Sub dgvVarie_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvVarie.SelectionChanged
 
-        If PermissionType = 1 Then
+        If PermissionType = PermissionTypes.Amministratore Then
             Try
                 btnEliminaVarie.Enabled = dgvVarie.SelectedRows.Count > 0
             Catch ex As Exception

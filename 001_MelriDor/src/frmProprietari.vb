@@ -5,7 +5,7 @@ Public Class frmProprietari
 
     Private Sub frmProprietari_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Il bottone AGGIUNGI è attivo solo se si possiedono i diritti
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnAggiungi.Enabled = False
         End If
 

@@ -9,7 +9,7 @@ Public Class frmProprietariDet
     Dim localID As Int32 = 0
 
     Private Sub frmProprietariDet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
         End If

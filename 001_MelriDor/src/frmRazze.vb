@@ -19,7 +19,7 @@ Public Class frmRazze
     ''' </summary>
     Private Sub frmRazze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only permission type 1 may add breeds; every other value disables the button.
-        If Shc.PermissionType <> 1 Then btnAggiungi.Enabled = False
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then btnAggiungi.Enabled = False
 
         ' The inner join drops breeds without a matching affix. Column order (ID, breed, affix)
         ' fixes the indices used below.

@@ -9,7 +9,7 @@ Public Class frmRelProprietario
     Private Sub frmRelProprietario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'controllo permessi
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
 
             '-CREAZIONE
             btnAggiungi.Enabled = False

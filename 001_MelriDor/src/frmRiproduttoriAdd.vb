@@ -11,7 +11,7 @@ Public Class frmRiproduttoriAdd
 
 
         ' Users without permission type 1 can open the form but cannot save.
-        If (Shc.PermissionType <> 1) Then
+        If (Shc.PermissionType <> Shc.PermissionTypes.Amministratore) Then
             btnSalva.Enabled = False
 
         End If

@@ -13,7 +13,7 @@ Public Class frmSanitaria
     End Sub
 
     Private Sub frmSanitaria_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Shc.PermissionType <> 1 Then btnAggiungi.Enabled = False
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then btnAggiungi.Enabled = False
 
         localID = Shc.SelectedID
         Shc.SelectedID = 0

@@ -93,7 +93,7 @@ Public Class frmSanitariaDet
 
     Private Sub frmSanitariaDet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only permission type 1 may edit or disable the record.
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
         End If

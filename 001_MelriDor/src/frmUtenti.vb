@@ -2,7 +2,7 @@ Public Class frmUtenti
 
     Private Sub frmUtenti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only permission level 1 may add accounts.
-        If PermissionType <> 1 Then
+        If PermissionType <> PermissionTypes.Amministratore Then
             btnAggiungi.Enabled = False
         End If
 

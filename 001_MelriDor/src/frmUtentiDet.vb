@@ -6,7 +6,7 @@ Public Class frmUtentiDet
 
     Private Sub frmUtentiDet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        If Shc.PermissionType <> 1 Then
+        If Shc.PermissionType <> Shc.PermissionTypes.Amministratore Then
             btnModifica.Enabled = False
             btnElimina.Enabled = False
         End If
