@@ -245,7 +245,7 @@ Public Class frmAccoppiamentiDet
 
         Dim query As String
         Dim nome As String = ""
-        Dim idtipo As Short = 0
+        Dim IDRazza As Short = 0
 
         ' The shared SelectedID is read once and reset to 0, so this form keeps its own copy in
         ' localID.
@@ -260,8 +260,8 @@ Public Class frmAccoppiamentiDet
         ' here.
         WorkingData = DataManagerFactory.GetDataManager(query)
         nome = WorkingData.Table.Rows(0).Item(1)
-        ' idtipo is a Short, so a breed ID above 32767 overflows on this assignment.
-        idtipo = WorkingData.Table.Rows(0).Item(0)
+        ' IDRazza is a Short, so a breed ID above 32767 overflows on this assignment.
+        IDRazza = WorkingData.Table.Rows(0).Item(0)
         LocalID2 = WorkingData.Table.Rows(0).Item(2)
 
         lblTitNome.Text = nome
@@ -278,7 +278,7 @@ Public Class frmAccoppiamentiDet
 
         ' Only enabled males of the female's breed with IDTipo 2 are offered as studs.
         PopolaCombo(cbStallone, "SELECT ID, UCASE(Nome) as NOME FROM Soggetti WHERE Abilitato = true AND IDRazza = " & _
-                    idtipo & " AND IDTipo = 2 AND Sesso = 'M' ORDER BY Nome", True)
+                    IDRazza & " AND IDTipo = 2 AND Sesso = 'M' ORDER BY Nome", True)
 
         PopolaComboStatica(cbEsito, {"", "GRAVIDA", "NON GRAVIDA"})
 
