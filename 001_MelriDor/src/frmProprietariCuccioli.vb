@@ -6,7 +6,7 @@ Public Class frmProprietariCuccioli
 
     Private localID As Integer = 0
 
-    Private Sub frmStatCuccioli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmProprietariCuccioli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Keep the owner ID handed over by the caller and clear the shared value so no later form
         ' reuses it.
         localID = Shc.SelectedID
