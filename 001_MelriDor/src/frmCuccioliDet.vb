@@ -100,23 +100,6 @@ Public Class frmCuccioliDet
         cbStato.Enabled = False : cbStato.BackColor = Color.FromArgb(225, 210, 185)
         cbPedigree.Enabled = False : cbPedigree.BackColor = Color.FromArgb(225, 210, 185)
 
-        Dim tmpBirthdate As Object = tbNascita.Text
-        If tmpBirthdate <> "" And tmpBirthdate <> "0" Then
-            tmpBirthdate = Shc.SetData(tmpBirthdate)
-        End If
-        Dim tmpDeathDate As Object = tbMorte.Text
-        If tmpDeathDate <> "" And tmpDeathDate <> "0" Then
-            tmpDeathDate = Shc.SetData(tmpDeathDate)
-        End If
-        Dim tmpBuyDate As Object = tbAcquistato.Text
-        If tmpBuyDate <> "" And tmpBuyDate <> "0" Then
-            tmpBuyDate = Shc.SetData(tmpBuyDate)
-        End If
-        Dim tmpSellDate As Object = tbCeduto.Text
-        If tmpSellDate <> "" And tmpSellDate <> "0" Then
-            tmpSellDate = Shc.SetData(tmpSellDate)
-        End If
-
         ' This query uses the raw column names, unlike the load query. The row is fetched again by
         ' ID, and Shc.SettaDate receives both this row and the bound row at BM.Position before
         ' TmpData.Update writes it.

@@ -12,22 +12,22 @@ Public Class frmUtentiDet
         End If
 
         tbCognome.ReadOnly = True
-        tbCognome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbCognome.BackColor = Color.FromArgb(225, 210, 185)
 
         tbNome.ReadOnly = True
-        tbNome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbNome.BackColor = Color.FromArgb(225, 210, 185)
 
         tbUserID.Enabled = True
-        tbUserID.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbUserID.BackColor = Color.FromArgb(225, 210, 185)
 
         tbPWD.ReadOnly = True
-        tbPWD.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbPWD.BackColor = Color.FromArgb(225, 210, 185)
 
         cbPermesso.Enabled = False
-        cbPermesso.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        cbPermesso.BackColor = Color.FromArgb(225, 210, 185)
 
         tbNote.ReadOnly = True
-        tbNote.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbNote.BackColor = Color.FromArgb(225, 210, 185)
 
         Dim sqlString As String = "SELECT Utenti.ID, UCase(Utenti.Cognome) AS Cognome, UCase(Utenti.Nome) AS Nome, " & _
                                   "UCase(Utenti.UserId) AS UserID, Utenti.Pwd, Utenti.IdPermesso, " & _
@@ -70,22 +70,22 @@ Public Class frmUtentiDet
         btnAnnulla.Visible = False
 
         tbCognome.ReadOnly = True
-        tbCognome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbCognome.BackColor = Color.FromArgb(225, 210, 185)
 
         tbNome.ReadOnly = True
-        tbNome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbNome.BackColor = Color.FromArgb(225, 210, 185)
 
         tbUserID.Enabled = True
-        tbUserID.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbUserID.BackColor = Color.FromArgb(225, 210, 185)
 
         tbPWD.ReadOnly = True
-        tbPWD.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbPWD.BackColor = Color.FromArgb(225, 210, 185)
 
         cbPermesso.Enabled = False
-        cbPermesso.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        cbPermesso.BackColor = Color.FromArgb(225, 210, 185)
 
         tbNote.ReadOnly = True
-        tbNote.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+        tbNote.BackColor = Color.FromArgb(225, 210, 185)
 
     End Sub
 
@@ -171,22 +171,22 @@ Public Class frmUtentiDet
             btnAnnulla.Visible = False
 
             tbCognome.ReadOnly = True
-            tbCognome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            tbCognome.BackColor = Color.FromArgb(225, 210, 185)
 
             tbNome.ReadOnly = True
-            tbNome.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            tbNome.BackColor = Color.FromArgb(225, 210, 185)
 
             tbUserID.Enabled = True
-            tbUserID.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            tbUserID.BackColor = Color.FromArgb(225, 210, 185)
 
             tbPWD.ReadOnly = True
-            tbPWD.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            tbPWD.BackColor = Color.FromArgb(225, 210, 185)
 
             cbPermesso.Enabled = False
-            cbPermesso.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            cbPermesso.BackColor = Color.FromArgb(225, 210, 185)
 
             tbNote.ReadOnly = True
-            tbNote.BackColor = Color.FromArgb(CType(225, Byte), CType(210, Byte), CType(185, Byte))
+            tbNote.BackColor = Color.FromArgb(225, 210, 185)
 
             'modifica del valore nel database
             Dim sqlTxt As String
